@@ -1,0 +1,26 @@
+' Stand-in for the RichTextBoxPrintCtrl print control (rtbPrint.RichTextBoxPrintCtrl): a RichTextBox
+' that prints its text page by page. The Windows message the original used is not here, so Print
+' draws the plain text with the box's font and colour, word-wrapped into the page's margins.
+Imports System.Drawing.Printing
+
+Namespace rtbPrint.RichTextBoxPrintCtrl
+
+    Public Class RichTextBoxPrintCtrl
+        Inherits RichTextBox
+
+        ''' <summary>Draws as much of the text [charFrom, charTo) as fits in e.MarginBounds (whole
+        ''' lines only) and returns the index of the first character not drawn.</summary>
+        Public Function Print(charFrom As Integer, charTo As Integer, e As PrintPageEventArgs) As Integer
+            Dim rest As String = Text.Substring(charFrom, Math.Min(charTo, Text.Length) - charFrom)
+            Dim area As New RectangleF(e.MarginBounds.X, e.MarginBounds.Y, e.MarginBounds.Width, e.MarginBounds.Height)
+            Using format As New StringFormat(StringFormatFlags.LineLimit), brush As New SolidBrush(ForeColor)
+                format.Trimming = StringTrimming.Word
+                Dim fitted, lines As Integer
+                e.Graphics.MeasureString(rest, Font, area.Size, format, fitted, lines)
+                e.Graphics.DrawString(rest.Substring(0, fitted), Font, brush, area, format)
+                Return charFrom + fitted
+            End Using
+        End Function
+    End Class
+
+End Namespace
