@@ -367,6 +367,13 @@ Namespace ComponentFactory.Krypton.Toolkit
             If StateCommon.Back.Color1.IsEmpty Then Panel.BackColor = SystemColors.Control
         End Sub
 
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            ' Sizes the inner panel at once, also while the designer has suspended layout, so that
+            ' its anchored children measure their distances against the final size.
+            Panel.Bounds = New Rectangle(Padding.Left, Padding.Top, Math.Max(0, Width - Padding.Horizontal), Math.Max(0, Height - Padding.Vertical))
+        End Sub
+
         ''' <summary>Raises Click as a click on the frame does.</summary>
         Public Sub PerformClick()
             OnClick(EventArgs.Empty)
