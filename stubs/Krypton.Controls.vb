@@ -395,6 +395,21 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateInactive As New PaletteFormState()
         Public Property GroupBackStyle As PaletteBackStyle
         Public Property GroupBorderStyle As PaletteBorderStyle
+        Private načteno As Boolean
+
+        Public Sub New()
+            ' The form goes where the code puts it: Mono would move a window to its default place
+            ' when the window is recreated.
+            StartPosition = FormStartPosition.Manual
+        End Sub
+
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            ' Mono raises Load again when a property set during Load (ShowInTaskbar) recreates the
+            ' window; a form loads once.
+            If načteno Then Return
+            načteno = True
+            MyBase.OnLoad(e)
+        End Sub
     End Class
 
     Public Class KryptonCheckBox

@@ -35,6 +35,8 @@ Public MustInherit Class TestBase
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
+        ' A window hidden to the tray is not among the open forms: the default instance goes too.
+        Gold_MyMemory_3.My.MyProject.Forms.Form1 = Nothing
         Pump(100)
         Vyčistit()
     End Sub
