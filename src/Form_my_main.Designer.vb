@@ -167,9 +167,9 @@ Partial Class Form_my_main
     Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 24)
     Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
     Me.TableLayoutPanel1.RowCount = 2
-    Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 104.0!))
+    Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
     Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 34.0!))
-    Me.TableLayoutPanel1.Size = New System.Drawing.Size(712, 138)
+    Me.TableLayoutPanel1.Size = New System.Drawing.Size(712, 144)
     Me.TableLayoutPanel1.TabIndex = 1
     Me.TableLayoutPanel1.Visible = False
     Me.TableLayoutPanel1.SetColumnSpan(Me.TableLayoutPanel34, 6)
@@ -185,7 +185,7 @@ Partial Class Form_my_main
     '
     Me.KryptonGroup6.Panel.Controls.Add(Me.TableLayoutPanel9)
     Me.KryptonGroup6.Panel.Controls.Add(Me.KryptonLabel6)
-    Me.KryptonGroup6.Size = New System.Drawing.Size(167, 100)
+    Me.KryptonGroup6.Size = New System.Drawing.Size(167, 106)
     Me.KryptonGroup6.TabIndex = 0
     '
     'TableLayoutPanel9
@@ -204,50 +204,54 @@ Partial Class Form_my_main
     Me.TableLayoutPanel9.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
     Me.TableLayoutPanel9.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
     Me.TableLayoutPanel9.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
-    Me.TableLayoutPanel9.Size = New System.Drawing.Size(165, 78)
+    Me.TableLayoutPanel9.Size = New System.Drawing.Size(165, 84)
     Me.TableLayoutPanel9.TabIndex = 0
     Me.TableLayoutPanel9.SetRowSpan(Me.KryptonButton14, 3)
     '
     'KryptonButton14
     '
     Me.KryptonButton14.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton14.Location = New System.Drawing.Point(3, 3)
+    Me.KryptonButton14.Location = New System.Drawing.Point(1, 1)
+    Me.KryptonButton14.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonButton14.Name = "KryptonButton14"
-    Me.KryptonButton14.Size = New System.Drawing.Size(52, 72)
+    Me.KryptonButton14.Size = New System.Drawing.Size(56, 82)
     Me.KryptonButton14.TabIndex = 0
     Me.KryptonButton14.Values.Text = "Vložit"
     '
     'KryptonButton15
     '
     Me.KryptonButton15.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton15.Location = New System.Drawing.Point(61, 3)
+    Me.KryptonButton15.Location = New System.Drawing.Point(59, 1)
+    Me.KryptonButton15.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonButton15.Name = "KryptonButton15"
-    Me.KryptonButton15.Size = New System.Drawing.Size(101, 20)
+    Me.KryptonButton15.Size = New System.Drawing.Size(105, 26)
     Me.KryptonButton15.TabIndex = 1
     Me.KryptonButton15.Values.Text = "Kopírovat"
     '
     'KryptonButton16
     '
     Me.KryptonButton16.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton16.Location = New System.Drawing.Point(61, 29)
+    Me.KryptonButton16.Location = New System.Drawing.Point(59, 29)
+    Me.KryptonButton16.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonButton16.Name = "KryptonButton16"
-    Me.KryptonButton16.Size = New System.Drawing.Size(101, 20)
+    Me.KryptonButton16.Size = New System.Drawing.Size(105, 26)
     Me.KryptonButton16.TabIndex = 2
     Me.KryptonButton16.Values.Text = "Vyjmout"
     '
     'KryptonButton13
     '
     Me.KryptonButton13.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton13.Location = New System.Drawing.Point(61, 55)
+    Me.KryptonButton13.Location = New System.Drawing.Point(59, 57)
+    Me.KryptonButton13.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonButton13.Name = "KryptonButton13"
-    Me.KryptonButton13.Size = New System.Drawing.Size(101, 20)
+    Me.KryptonButton13.Size = New System.Drawing.Size(105, 26)
     Me.KryptonButton13.TabIndex = 3
     Me.KryptonButton13.Values.Text = "Smazat schránku"
     '
     'KryptonLabel6
     '
     Me.KryptonLabel6.Dock = System.Windows.Forms.DockStyle.Bottom
-    Me.KryptonLabel6.Location = New System.Drawing.Point(0, 78)
+    Me.KryptonLabel6.Location = New System.Drawing.Point(0, 84)
     Me.KryptonLabel6.Name = "KryptonLabel6"
     Me.KryptonLabel6.Size = New System.Drawing.Size(165, 20)
     Me.KryptonLabel6.TabIndex = 1
@@ -264,7 +268,7 @@ Partial Class Form_my_main
     '
     Me.KryptonGroup8.Panel.Controls.Add(Me.TableLayoutPanel15)
     Me.KryptonGroup8.Panel.Controls.Add(Me.KryptonLabel9)
-    Me.KryptonGroup8.Size = New System.Drawing.Size(67, 100)
+    Me.KryptonGroup8.Size = New System.Drawing.Size(67, 106)
     Me.KryptonGroup8.TabIndex = 1
     '
     'TableLayoutPanel15
@@ -279,31 +283,33 @@ Partial Class Form_my_main
     Me.TableLayoutPanel15.RowCount = 2
     Me.TableLayoutPanel15.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
     Me.TableLayoutPanel15.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-    Me.TableLayoutPanel15.Size = New System.Drawing.Size(65, 78)
+    Me.TableLayoutPanel15.Size = New System.Drawing.Size(65, 84)
     Me.TableLayoutPanel15.TabIndex = 0
     '
     'KryptonButton22
     '
     Me.KryptonButton22.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton22.Location = New System.Drawing.Point(3, 3)
+    Me.KryptonButton22.Location = New System.Drawing.Point(1, 1)
+    Me.KryptonButton22.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonButton22.Name = "KryptonButton22"
-    Me.KryptonButton22.Size = New System.Drawing.Size(59, 33)
+    Me.KryptonButton22.Size = New System.Drawing.Size(63, 40)
     Me.KryptonButton22.TabIndex = 0
     Me.KryptonButton22.Values.Text = "Zpět"
     '
     'KryptonButton24
     '
     Me.KryptonButton24.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton24.Location = New System.Drawing.Point(3, 42)
+    Me.KryptonButton24.Location = New System.Drawing.Point(1, 43)
+    Me.KryptonButton24.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonButton24.Name = "KryptonButton24"
-    Me.KryptonButton24.Size = New System.Drawing.Size(59, 33)
+    Me.KryptonButton24.Size = New System.Drawing.Size(63, 40)
     Me.KryptonButton24.TabIndex = 1
     Me.KryptonButton24.Values.Text = "Vpřed"
     '
     'KryptonLabel9
     '
     Me.KryptonLabel9.Dock = System.Windows.Forms.DockStyle.Bottom
-    Me.KryptonLabel9.Location = New System.Drawing.Point(0, 78)
+    Me.KryptonLabel9.Location = New System.Drawing.Point(0, 84)
     Me.KryptonLabel9.Name = "KryptonLabel9"
     Me.KryptonLabel9.Size = New System.Drawing.Size(65, 20)
     Me.KryptonLabel9.TabIndex = 1
@@ -320,7 +326,7 @@ Partial Class Form_my_main
     '
     Me.KryptonGroup9.Panel.Controls.Add(Me.TableLayoutPanel17)
     Me.KryptonGroup9.Panel.Controls.Add(Me.KryptonLabel10)
-    Me.KryptonGroup9.Size = New System.Drawing.Size(188, 100)
+    Me.KryptonGroup9.Size = New System.Drawing.Size(188, 106)
     Me.KryptonGroup9.TabIndex = 2
     '
     'TableLayoutPanel17
@@ -341,52 +347,57 @@ Partial Class Form_my_main
     Me.TableLayoutPanel17.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
     Me.TableLayoutPanel17.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
     Me.TableLayoutPanel17.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
-    Me.TableLayoutPanel17.Size = New System.Drawing.Size(186, 78)
+    Me.TableLayoutPanel17.Size = New System.Drawing.Size(186, 84)
     Me.TableLayoutPanel17.TabIndex = 0
     '
     'KryptonButton23
     '
     Me.KryptonButton23.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton23.Location = New System.Drawing.Point(3, 3)
+    Me.KryptonButton23.Location = New System.Drawing.Point(1, 1)
+    Me.KryptonButton23.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonButton23.Name = "KryptonButton23"
-    Me.KryptonButton23.Size = New System.Drawing.Size(87, 20)
+    Me.KryptonButton23.Size = New System.Drawing.Size(91, 26)
     Me.KryptonButton23.TabIndex = 0
     Me.KryptonButton23.Values.Text = "Tučně"
     '
     'KryptonButton21
     '
     Me.KryptonButton21.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton21.Location = New System.Drawing.Point(96, 3)
+    Me.KryptonButton21.Location = New System.Drawing.Point(94, 1)
+    Me.KryptonButton21.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonButton21.Name = "KryptonButton21"
-    Me.KryptonButton21.Size = New System.Drawing.Size(87, 20)
+    Me.KryptonButton21.Size = New System.Drawing.Size(91, 26)
     Me.KryptonButton21.TabIndex = 1
     Me.KryptonButton21.Values.Text = "Písmo"
     '
     'KryptonButton25
     '
     Me.KryptonButton25.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton25.Location = New System.Drawing.Point(3, 29)
+    Me.KryptonButton25.Location = New System.Drawing.Point(1, 29)
+    Me.KryptonButton25.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonButton25.Name = "KryptonButton25"
-    Me.KryptonButton25.Size = New System.Drawing.Size(87, 20)
+    Me.KryptonButton25.Size = New System.Drawing.Size(91, 26)
     Me.KryptonButton25.TabIndex = 2
     Me.KryptonButton25.Values.Text = "Kurzíva"
     '
     'KryptonColorButton1
     '
     Me.KryptonColorButton1.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonColorButton1.Location = New System.Drawing.Point(96, 29)
+    Me.KryptonColorButton1.Location = New System.Drawing.Point(94, 29)
+    Me.KryptonColorButton1.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonColorButton1.Name = "KryptonColorButton1"
     Me.KryptonColorButton1.SelectedColor = System.Drawing.Color.Black
-    Me.KryptonColorButton1.Size = New System.Drawing.Size(87, 20)
+    Me.KryptonColorButton1.Size = New System.Drawing.Size(91, 26)
     Me.KryptonColorButton1.TabIndex = 3
     Me.KryptonColorButton1.Values.Text = "Barva"
     '
     'KryptonButton31
     '
     Me.KryptonButton31.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton31.Location = New System.Drawing.Point(3, 55)
+    Me.KryptonButton31.Location = New System.Drawing.Point(1, 57)
+    Me.KryptonButton31.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonButton31.Name = "KryptonButton31"
-    Me.KryptonButton31.Size = New System.Drawing.Size(87, 20)
+    Me.KryptonButton31.Size = New System.Drawing.Size(91, 26)
     Me.KryptonButton31.TabIndex = 4
     Me.KryptonButton31.Values.Text = "Podtržení"
     '
@@ -400,11 +411,12 @@ Partial Class Form_my_main
     Me.TableLayoutPanel19.Controls.Add(Me.KryptonButton30, 1, 0)
     Me.TableLayoutPanel19.Controls.Add(Me.KryptonButton29, 2, 0)
     Me.TableLayoutPanel19.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.TableLayoutPanel19.Location = New System.Drawing.Point(96, 55)
+    Me.TableLayoutPanel19.Location = New System.Drawing.Point(94, 57)
+    Me.TableLayoutPanel19.Margin = New System.Windows.Forms.Padding(1)
     Me.TableLayoutPanel19.Name = "TableLayoutPanel19"
     Me.TableLayoutPanel19.RowCount = 1
     Me.TableLayoutPanel19.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-    Me.TableLayoutPanel19.Size = New System.Drawing.Size(87, 20)
+    Me.TableLayoutPanel19.Size = New System.Drawing.Size(91, 26)
     Me.TableLayoutPanel19.TabIndex = 5
     '
     'KryptonNumericUpDown1
@@ -415,7 +427,7 @@ Partial Class Form_my_main
     Me.KryptonNumericUpDown1.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
     Me.KryptonNumericUpDown1.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
     Me.KryptonNumericUpDown1.Name = "KryptonNumericUpDown1"
-    Me.KryptonNumericUpDown1.Size = New System.Drawing.Size(43, 20)
+    Me.KryptonNumericUpDown1.Size = New System.Drawing.Size(47, 26)
     Me.KryptonNumericUpDown1.TabIndex = 0
     Me.KryptonNumericUpDown1.Value = New Decimal(New Integer() {9, 0, 0, 0})
     Me.ToolTip2.SetToolTip(Me.KryptonNumericUpDown1, "Velikost písma")
@@ -423,10 +435,10 @@ Partial Class Form_my_main
     'KryptonButton30
     '
     Me.KryptonButton30.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton30.Location = New System.Drawing.Point(43, 0)
+    Me.KryptonButton30.Location = New System.Drawing.Point(47, 0)
     Me.KryptonButton30.Margin = New System.Windows.Forms.Padding(0)
     Me.KryptonButton30.Name = "KryptonButton30"
-    Me.KryptonButton30.Size = New System.Drawing.Size(22, 20)
+    Me.KryptonButton30.Size = New System.Drawing.Size(22, 26)
     Me.KryptonButton30.TabIndex = 1
     Me.ToolTip2.SetToolTip(Me.KryptonButton30, "Zvětšit písmo")
     Me.KryptonButton30.Values.Text = "+"
@@ -434,10 +446,10 @@ Partial Class Form_my_main
     'KryptonButton29
     '
     Me.KryptonButton29.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton29.Location = New System.Drawing.Point(65, 0)
+    Me.KryptonButton29.Location = New System.Drawing.Point(69, 0)
     Me.KryptonButton29.Margin = New System.Windows.Forms.Padding(0)
     Me.KryptonButton29.Name = "KryptonButton29"
-    Me.KryptonButton29.Size = New System.Drawing.Size(22, 20)
+    Me.KryptonButton29.Size = New System.Drawing.Size(22, 26)
     Me.KryptonButton29.TabIndex = 2
     Me.ToolTip2.SetToolTip(Me.KryptonButton29, "Zmenšit písmo")
     Me.KryptonButton29.Values.Text = "-"
@@ -445,7 +457,7 @@ Partial Class Form_my_main
     'KryptonLabel10
     '
     Me.KryptonLabel10.Dock = System.Windows.Forms.DockStyle.Bottom
-    Me.KryptonLabel10.Location = New System.Drawing.Point(0, 78)
+    Me.KryptonLabel10.Location = New System.Drawing.Point(0, 84)
     Me.KryptonLabel10.Name = "KryptonLabel10"
     Me.KryptonLabel10.Size = New System.Drawing.Size(186, 20)
     Me.KryptonLabel10.TabIndex = 1
@@ -462,7 +474,7 @@ Partial Class Form_my_main
     '
     Me.KryptonGroup7.Panel.Controls.Add(Me.TableLayoutPanel13)
     Me.KryptonGroup7.Panel.Controls.Add(Me.KryptonLabel8)
-    Me.KryptonGroup7.Size = New System.Drawing.Size(81, 100)
+    Me.KryptonGroup7.Size = New System.Drawing.Size(81, 106)
     Me.KryptonGroup7.TabIndex = 3
     '
     'TableLayoutPanel13
@@ -479,40 +491,43 @@ Partial Class Form_my_main
     Me.TableLayoutPanel13.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
     Me.TableLayoutPanel13.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
     Me.TableLayoutPanel13.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
-    Me.TableLayoutPanel13.Size = New System.Drawing.Size(79, 78)
+    Me.TableLayoutPanel13.Size = New System.Drawing.Size(79, 84)
     Me.TableLayoutPanel13.TabIndex = 0
     '
     'KryptonButton32
     '
     Me.KryptonButton32.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton32.Location = New System.Drawing.Point(3, 3)
+    Me.KryptonButton32.Location = New System.Drawing.Point(1, 1)
+    Me.KryptonButton32.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonButton32.Name = "KryptonButton32"
-    Me.KryptonButton32.Size = New System.Drawing.Size(73, 20)
+    Me.KryptonButton32.Size = New System.Drawing.Size(77, 26)
     Me.KryptonButton32.TabIndex = 0
     Me.KryptonButton32.Values.Text = "Vlevo"
     '
     'KryptonButton28
     '
     Me.KryptonButton28.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton28.Location = New System.Drawing.Point(3, 29)
+    Me.KryptonButton28.Location = New System.Drawing.Point(1, 29)
+    Me.KryptonButton28.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonButton28.Name = "KryptonButton28"
-    Me.KryptonButton28.Size = New System.Drawing.Size(73, 20)
+    Me.KryptonButton28.Size = New System.Drawing.Size(77, 26)
     Me.KryptonButton28.TabIndex = 1
     Me.KryptonButton28.Values.Text = "Na střed"
     '
     'KryptonButton26
     '
     Me.KryptonButton26.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton26.Location = New System.Drawing.Point(3, 55)
+    Me.KryptonButton26.Location = New System.Drawing.Point(1, 57)
+    Me.KryptonButton26.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonButton26.Name = "KryptonButton26"
-    Me.KryptonButton26.Size = New System.Drawing.Size(73, 20)
+    Me.KryptonButton26.Size = New System.Drawing.Size(77, 26)
     Me.KryptonButton26.TabIndex = 2
     Me.KryptonButton26.Values.Text = "Vpravo"
     '
     'KryptonLabel8
     '
     Me.KryptonLabel8.Dock = System.Windows.Forms.DockStyle.Bottom
-    Me.KryptonLabel8.Location = New System.Drawing.Point(0, 78)
+    Me.KryptonLabel8.Location = New System.Drawing.Point(0, 84)
     Me.KryptonLabel8.Name = "KryptonLabel8"
     Me.KryptonLabel8.Size = New System.Drawing.Size(79, 20)
     Me.KryptonLabel8.TabIndex = 1
@@ -529,7 +544,7 @@ Partial Class Form_my_main
     '
     Me.KryptonGroup10.Panel.Controls.Add(Me.TableLayoutPanel22)
     Me.KryptonGroup10.Panel.Controls.Add(Me.KryptonLabel12)
-    Me.KryptonGroup10.Size = New System.Drawing.Size(81, 100)
+    Me.KryptonGroup10.Size = New System.Drawing.Size(81, 106)
     Me.KryptonGroup10.TabIndex = 4
     '
     'TableLayoutPanel22
@@ -544,15 +559,16 @@ Partial Class Form_my_main
     Me.TableLayoutPanel22.RowCount = 2
     Me.TableLayoutPanel22.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
     Me.TableLayoutPanel22.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-    Me.TableLayoutPanel22.Size = New System.Drawing.Size(79, 78)
+    Me.TableLayoutPanel22.Size = New System.Drawing.Size(79, 84)
     Me.TableLayoutPanel22.TabIndex = 0
     '
     'KryptonButton34
     '
     Me.KryptonButton34.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonButton34.Location = New System.Drawing.Point(3, 3)
+    Me.KryptonButton34.Location = New System.Drawing.Point(1, 1)
+    Me.KryptonButton34.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonButton34.Name = "KryptonButton34"
-    Me.KryptonButton34.Size = New System.Drawing.Size(73, 33)
+    Me.KryptonButton34.Size = New System.Drawing.Size(77, 40)
     Me.KryptonButton34.TabIndex = 0
     Me.KryptonButton34.Values.Text = "Tisk"
     '
@@ -560,16 +576,17 @@ Partial Class Form_my_main
     '
     Me.KryptonDropButton1.Dock = System.Windows.Forms.DockStyle.Fill
     Me.KryptonDropButton1.KryptonContextMenu = Me.cmTisk
-    Me.KryptonDropButton1.Location = New System.Drawing.Point(3, 42)
+    Me.KryptonDropButton1.Location = New System.Drawing.Point(1, 43)
+    Me.KryptonDropButton1.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonDropButton1.Name = "KryptonDropButton1"
-    Me.KryptonDropButton1.Size = New System.Drawing.Size(73, 33)
+    Me.KryptonDropButton1.Size = New System.Drawing.Size(77, 40)
     Me.KryptonDropButton1.TabIndex = 1
     Me.KryptonDropButton1.Values.Text = "Možnosti"
     '
     'KryptonLabel12
     '
     Me.KryptonLabel12.Dock = System.Windows.Forms.DockStyle.Bottom
-    Me.KryptonLabel12.Location = New System.Drawing.Point(0, 78)
+    Me.KryptonLabel12.Location = New System.Drawing.Point(0, 84)
     Me.KryptonLabel12.Name = "KryptonLabel12"
     Me.KryptonLabel12.Size = New System.Drawing.Size(79, 20)
     Me.KryptonLabel12.TabIndex = 1
@@ -586,7 +603,7 @@ Partial Class Form_my_main
     '
     Me.KryptonGroup11.Panel.Controls.Add(Me.TableLayoutPanel24)
     Me.KryptonGroup11.Panel.Controls.Add(Me.KryptonLabel13)
-    Me.KryptonGroup11.Size = New System.Drawing.Size(104, 100)
+    Me.KryptonGroup11.Size = New System.Drawing.Size(104, 106)
     Me.KryptonGroup11.TabIndex = 5
     '
     'TableLayoutPanel24
@@ -601,16 +618,17 @@ Partial Class Form_my_main
     Me.TableLayoutPanel24.RowCount = 2
     Me.TableLayoutPanel24.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
     Me.TableLayoutPanel24.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-    Me.TableLayoutPanel24.Size = New System.Drawing.Size(102, 78)
+    Me.TableLayoutPanel24.Size = New System.Drawing.Size(102, 84)
     Me.TableLayoutPanel24.TabIndex = 0
     '
     'KryptonDropButton2
     '
     Me.KryptonDropButton2.Dock = System.Windows.Forms.DockStyle.Fill
     Me.KryptonDropButton2.KryptonContextMenu = Me.cmVložitČas
-    Me.KryptonDropButton2.Location = New System.Drawing.Point(3, 3)
+    Me.KryptonDropButton2.Location = New System.Drawing.Point(1, 1)
+    Me.KryptonDropButton2.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonDropButton2.Name = "KryptonDropButton2"
-    Me.KryptonDropButton2.Size = New System.Drawing.Size(96, 33)
+    Me.KryptonDropButton2.Size = New System.Drawing.Size(100, 40)
     Me.KryptonDropButton2.TabIndex = 0
     Me.KryptonDropButton2.Values.Text = "Datum a čas"
     '
@@ -618,16 +636,17 @@ Partial Class Form_my_main
     '
     Me.KryptonDropButton3.Dock = System.Windows.Forms.DockStyle.Fill
     Me.KryptonDropButton3.KryptonContextMenu = Me.cmVložitSymbol
-    Me.KryptonDropButton3.Location = New System.Drawing.Point(3, 42)
+    Me.KryptonDropButton3.Location = New System.Drawing.Point(1, 43)
+    Me.KryptonDropButton3.Margin = New System.Windows.Forms.Padding(1)
     Me.KryptonDropButton3.Name = "KryptonDropButton3"
-    Me.KryptonDropButton3.Size = New System.Drawing.Size(96, 33)
+    Me.KryptonDropButton3.Size = New System.Drawing.Size(100, 40)
     Me.KryptonDropButton3.TabIndex = 1
     Me.KryptonDropButton3.Values.Text = "Symbol"
     '
     'KryptonLabel13
     '
     Me.KryptonLabel13.Dock = System.Windows.Forms.DockStyle.Bottom
-    Me.KryptonLabel13.Location = New System.Drawing.Point(0, 78)
+    Me.KryptonLabel13.Location = New System.Drawing.Point(0, 84)
     Me.KryptonLabel13.Name = "KryptonLabel13"
     Me.KryptonLabel13.Size = New System.Drawing.Size(102, 20)
     Me.KryptonLabel13.TabIndex = 1
@@ -647,7 +666,7 @@ Partial Class Form_my_main
     Me.TableLayoutPanel34.Controls.Add(Me.btnNeulož, 3, 0)
     Me.TableLayoutPanel34.Controls.Add(Me.KryptonCheckButton1, 4, 0)
     Me.TableLayoutPanel34.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.TableLayoutPanel34.Location = New System.Drawing.Point(0, 104)
+    Me.TableLayoutPanel34.Location = New System.Drawing.Point(0, 110)
     Me.TableLayoutPanel34.Margin = New System.Windows.Forms.Padding(0)
     Me.TableLayoutPanel34.Name = "TableLayoutPanel34"
     Me.TableLayoutPanel34.RowCount = 1
@@ -714,11 +733,11 @@ Partial Class Form_my_main
     Me.TableLayoutPanel20.Controls.Add(Me.KryptonGroup5, 0, 0)
     Me.TableLayoutPanel20.Controls.Add(Me.rtBox, 1, 0)
     Me.TableLayoutPanel20.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.TableLayoutPanel20.Location = New System.Drawing.Point(0, 162)
+    Me.TableLayoutPanel20.Location = New System.Drawing.Point(0, 168)
     Me.TableLayoutPanel20.Name = "TableLayoutPanel20"
     Me.TableLayoutPanel20.RowCount = 1
     Me.TableLayoutPanel20.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-    Me.TableLayoutPanel20.Size = New System.Drawing.Size(712, 453)
+    Me.TableLayoutPanel20.Size = New System.Drawing.Size(712, 447)
     Me.TableLayoutPanel20.TabIndex = 0
     '
     'KryptonGroup5
@@ -730,9 +749,9 @@ Partial Class Form_my_main
     'KryptonGroup5.Panel
     '
     Me.KryptonGroup5.Panel.Controls.Add(Me.TableLayoutPanel6)
-    Me.KryptonGroup5.Size = New System.Drawing.Size(171, 447)
+    Me.KryptonGroup5.Size = New System.Drawing.Size(171, 441)
     Me.KryptonGroup5.StateCommon.Border.Color1 = System.Drawing.Color.FromArgb(CType(CType(153, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(204, Byte), Integer))
-    Me.KryptonGroup5.StateCommon.Border.Width = 3
+    Me.KryptonGroup5.StateCommon.Border.Width = 5
     Me.KryptonGroup5.TabIndex = 0
     '
     'TableLayoutPanel6
@@ -755,7 +774,7 @@ Partial Class Form_my_main
     Me.TableLayoutPanel6.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 22.0!))
     Me.TableLayoutPanel6.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 28.0!))
     Me.TableLayoutPanel6.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-    Me.TableLayoutPanel6.Size = New System.Drawing.Size(165, 441)
+    Me.TableLayoutPanel6.Size = New System.Drawing.Size(165, 435)
     Me.TableLayoutPanel6.TabIndex = 0
     Me.TableLayoutPanel6.Visible = False
     '
@@ -783,13 +802,13 @@ Partial Class Form_my_main
     Me.KryptonListBox1.Dock = System.Windows.Forms.DockStyle.Fill
     Me.KryptonListBox1.Location = New System.Drawing.Point(3, 53)
     Me.KryptonListBox1.Name = "KryptonListBox1"
-    Me.KryptonListBox1.Size = New System.Drawing.Size(159, 164)
+    Me.KryptonListBox1.Size = New System.Drawing.Size(159, 161)
     Me.KryptonListBox1.TabIndex = 2
     '
     'KryptonLabel11
     '
     Me.KryptonLabel11.Anchor = System.Windows.Forms.AnchorStyles.Left
-    Me.KryptonLabel11.Location = New System.Drawing.Point(3, 221)
+    Me.KryptonLabel11.Location = New System.Drawing.Point(3, 218)
     Me.KryptonLabel11.Name = "KryptonLabel11"
     Me.KryptonLabel11.Size = New System.Drawing.Size(120, 20)
     Me.KryptonLabel11.TabIndex = 3
@@ -800,7 +819,7 @@ Partial Class Form_my_main
     Me.cbPoznámka.Dock = System.Windows.Forms.DockStyle.Fill
     Me.cbPoznámka.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
     Me.cbPoznámka.DropDownWidth = 159
-    Me.cbPoznámka.Location = New System.Drawing.Point(3, 245)
+    Me.cbPoznámka.Location = New System.Drawing.Point(3, 242)
     Me.cbPoznámka.Name = "cbPoznámka"
     Me.cbPoznámka.Size = New System.Drawing.Size(159, 21)
     Me.cbPoznámka.TabIndex = 4
@@ -808,9 +827,9 @@ Partial Class Form_my_main
     'KryptonListBox2
     '
     Me.KryptonListBox2.Dock = System.Windows.Forms.DockStyle.Fill
-    Me.KryptonListBox2.Location = New System.Drawing.Point(3, 273)
+    Me.KryptonListBox2.Location = New System.Drawing.Point(3, 270)
     Me.KryptonListBox2.Name = "KryptonListBox2"
-    Me.KryptonListBox2.Size = New System.Drawing.Size(159, 164)
+    Me.KryptonListBox2.Size = New System.Drawing.Size(159, 161)
     Me.KryptonListBox2.TabIndex = 5
     '
     'rtBox
@@ -818,7 +837,7 @@ Partial Class Form_my_main
     Me.rtBox.Dock = System.Windows.Forms.DockStyle.Fill
     Me.rtBox.Location = New System.Drawing.Point(180, 3)
     Me.rtBox.Name = "rtBox"
-    Me.rtBox.Size = New System.Drawing.Size(529, 447)
+    Me.rtBox.Size = New System.Drawing.Size(529, 441)
     Me.rtBox.TabIndex = 1
     Me.rtBox.Text = ""
     '
@@ -976,6 +995,7 @@ Partial Class Form_my_main
     '
     Me.cmTisk.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.KryptonContextMenuHeading1, Me.KryptonContextMenuItems1})
     Me.KryptonContextMenuHeading1.ExtraText = ""
+    Me.KryptonContextMenuHeading1.Text = "Tisk"
     Me.KryptonContextMenuItems1.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.KryptonContextMenuItem1, Me.KryptonContextMenuSeparator1, Me.KryptonContextMenuItem2})
     Me.KryptonContextMenuItem1.Text = "Vzhled stránky"
     Me.KryptonContextMenuItem2.Text = "Náhled tisku"
@@ -984,6 +1004,7 @@ Partial Class Form_my_main
     '
     Me.cmVložitČas.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.KryptonContextMenuHeading2, Me.KryptonContextMenuItems2})
     Me.KryptonContextMenuHeading2.ExtraText = ""
+    Me.KryptonContextMenuHeading2.Text = "Datum a čas"
     Me.KryptonContextMenuItems2.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.cmiVložitDatum, Me.cmiVložitCas, Me.cmiVložitDatumČas, Me.KryptonContextMenuSeparator3, Me.cmiVložitZáhlaví})
     Me.cmiVložitDatum.Text = "Datum"
     Me.cmiVložitCas.Text = "Čas"
@@ -994,10 +1015,12 @@ Partial Class Form_my_main
     '
     Me.cmVložitSymbol.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.KryptonContextMenuHeading3, Me.KryptonContextMenuImageSelect1, Me.KryptonContextMenuHeading4, Me.KryptonContextMenuImageSelect2})
     Me.KryptonContextMenuHeading3.ExtraText = ""
+    Me.KryptonContextMenuHeading3.Text = "Symboly"
     Me.KryptonContextMenuImageSelect1.ImageIndexEnd = 3
     Me.KryptonContextMenuImageSelect1.ImageIndexStart = 0
     Me.KryptonContextMenuImageSelect1.ImageList = Me.ImageList1
     Me.KryptonContextMenuHeading4.ExtraText = ""
+    Me.KryptonContextMenuHeading4.Text = "Další symboly"
     Me.KryptonContextMenuImageSelect2.ImageIndexEnd = 3
     Me.KryptonContextMenuImageSelect2.ImageIndexStart = 0
     Me.KryptonContextMenuImageSelect2.ImageList = Me.ImageList2
