@@ -8,6 +8,12 @@ Namespace rtbPrint.RichTextBoxPrintCtrl
     Public Class RichTextBoxPrintCtrl
         Inherits RichTextBox
 
+        ''' <summary>Loads as the Windows box does, raising TextChanged; Mono's box raises none.</summary>
+        Public Shadows Sub LoadFile(path As String, fileType As RichTextBoxStreamType)
+            MyBase.LoadFile(path, fileType)
+            OnTextChanged(EventArgs.Empty)
+        End Sub
+
         ''' <summary>Draws as much of the text [charFrom, charTo) as fits in e.MarginBounds (whole
         ''' lines only) and returns the index of the first character not drawn.</summary>
         Public Function Print(charFrom As Integer, charTo As Integer, e As PrintPageEventArgs) As Integer
