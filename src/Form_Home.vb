@@ -8,7 +8,7 @@ Public Class Form_Home
         ' ZápisHistorie writes history.txt as Unicode plain text. A missing file leaves the box
         ' empty.
         Try
-            rtbHistorie.LoadFile(My.Application.Info.DirectoryPath & "\history.txt", RichTextBoxStreamType.UnicodePlainText)
+            rtbHistorie.Text = IO.File.ReadAllText(My.Application.Info.DirectoryPath & "\history.txt", System.Text.Encoding.Unicode)
         Catch ex As Exception
             rtbHistorie.Text = ""
         End Try

@@ -39,7 +39,7 @@ Partial Public Class Form_my_main
         Dim LoadedData As String = ""
 
         Try
-            HistoryTextBox.LoadFile(My.Application.Info.DirectoryPath & "\history.txt", RichTextBoxStreamType.UnicodePlainText)
+            HistoryTextBox.Text = IO.File.ReadAllText(My.Application.Info.DirectoryPath & "\history.txt", System.Text.Encoding.Unicode)
             LoadedData = HistoryTextBox.Text
         Catch ex As Exception
             HistoryTextBox.Text = ""

@@ -59,7 +59,8 @@ Public MustInherit Class TestBase
         Call New Gold_MyMemory_3.workIni.IniReader(Path.Combine(Složka, "set4.ini")).Write(section, key, value)
     End Sub
 
-    ''' <summary>Writes a note as the editor saves it: RTF holding the text.</summary>
+    ''' <summary>Writes a note as the editor saves it, RTF holding the text, and returns its path
+    ''' written as the program writes it: &lt;exe&gt;\host\user\group\name.rtf.</summary>
     Protected Function Poznámka(skupina As String, název As String, text As String) As String
         Directory.CreateDirectory(Path.Combine(Uživatel, skupina))
         Dim cesta As String = Path.Combine(Uživatel, skupina, název & ".rtf")
@@ -67,7 +68,7 @@ Public MustInherit Class TestBase
             box.Text = text
             box.SaveFile(cesta, RichTextBoxStreamType.RichText)
         End Using
-        Return cesta
+        Return Složka & "\" & Gold_MyMemory_3.My.MyProject.User.Name & "\" & skupina & "\" & název & ".rtf"
     End Function
 
     ''' <summary>Shows the main window as the program's start does and waits for its first page.</summary>
