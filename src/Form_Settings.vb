@@ -14,6 +14,7 @@ Public Class Form_Settings
             KryptonNumericUpDown1.Value = ini.ReadString("General", "Opac", 100)
         Catch ex As Exception
             ini.Write("General", "Opac", 100)
+            KryptonNumericUpDown1.Value = 100
         End Try
         Try
             ' Only text that converts to Boolean is accepted, otherwise the default is written
