@@ -223,6 +223,7 @@ Partial Public Class Form_my_main
                        "Chcete přejít na web a provést aktivaci?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     Process.Start("http://notes-app.example/")
                 End If
+                změnabarvy = False
                 Exit Sub
             End If
             rtBox.SelectionColor = KryptonColorButton1.SelectedColor
@@ -420,7 +421,7 @@ Partial Public Class Form_my_main
                 Dim naStran As Integer = 0
                 Dim posledniNStran As Integer = 0
                 For i = 0 To otevřenáPoznámka.Length - 1
-                    If otevřenáPoznámka.Substring(i, 1) = "\" Then
+                    If otevřenáPoznámka.Substring(i, 1) = "\" Or otevřenáPoznámka.Substring(i, 1) = "/" Then
                         posledniNStran = naStran
                         naStran = i
                     End If
