@@ -14,6 +14,27 @@ Namespace rtbPrint.RichTextBoxPrintCtrl
             OnTextChanged(EventArgs.Empty)
         End Sub
 
+        ''' <summary>Saves RTF that keeps letters beyond Latin-1 (ř, č, š...): Mono's writer puts
+        ''' their code as a longer \'xx escape, which no reader takes, so each becomes \uN?.</summary>
+        Public Shadows Sub SaveFile(path As String, fileType As RichTextBoxStreamType)
+            If fileType <> RichTextBoxStreamType.RichText Then
+                MyBase.SaveFile(path, fileType)
+                Return
+            End If
+            ' The escapes stand in the RTF in the order of the text's non-ASCII characters.
+            Dim znaky As IEnumerator(Of Char) = Text.Where(Function(c) AscW(c) > 127).GetEnumerator()
+            Dim opravené As String = System.Text.RegularExpressions.Regex.Replace(Rtf, "\\'([0-9A-Fa-f]+)",
+                Function(m)
+                    If Not znaky.MoveNext() Then Return m.Value
+                    Dim kód As Integer = AscW(znaky.Current) And &HFFFF
+                    Dim délka As Integer = Hex(kód).Length
+                    If kód <= 255 Then Return m.Value
+                    Dim zbytek As String = m.Groups(1).Value.Substring(Math.Min(délka, m.Groups(1).Value.Length))
+                    Return "\u" & CShort(If(kód > 32767, kód - 65536, kód)) & "?" & zbytek
+                End Function)
+            IO.File.WriteAllText(path, opravené)
+        End Sub
+
         ''' <summary>Draws as much of the text [charFrom, charTo) as fits in e.MarginBounds (whole
         ''' lines only) and returns the index of the first character not drawn.</summary>
         Public Function Print(charFrom As Integer, charTo As Integer, e As PrintPageEventArgs) As Integer
