@@ -374,11 +374,6 @@ Namespace ComponentFactory.Krypton.Toolkit
             Panel.Bounds = New Rectangle(Padding.Left, Padding.Top, Math.Max(0, Width - Padding.Horizontal), Math.Max(0, Height - Padding.Vertical))
         End Sub
 
-        ''' <summary>Raises Click as a click on the frame does.</summary>
-        Public Sub PerformClick()
-            OnClick(EventArgs.Empty)
-        End Sub
-
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             initializing = True
         End Sub

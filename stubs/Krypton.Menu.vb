@@ -8,17 +8,16 @@ Namespace ComponentFactory.Krypton.Toolkit
         Inherits Component
 
         Public ReadOnly Property Items As New List(Of KryptonContextMenuItemBase)
-        ''' <summary>The strip built by the last Show (Nothing before the first).</summary>
-        Public ReadOnly Property Strip As ContextMenuStrip
+        Friend Strip As ContextMenuStrip
 
         ''' <summary>Builds the strip from Items and shows it at a screen point.</summary>
         Public Sub Show(screenPoint As Point)
-            If _Strip IsNot Nothing Then _Strip.Dispose()
-            _Strip = New ContextMenuStrip()
+            If Strip IsNot Nothing Then Strip.Dispose()
+            Strip = New ContextMenuStrip()
             For Each item In Items
-                item.AddTo(_Strip.Items, Me)
+                item.AddTo(Strip.Items, Me)
             Next
-            _Strip.Show(screenPoint)
+            Strip.Show(screenPoint)
         End Sub
     End Class
 

@@ -253,7 +253,8 @@ Public Class EditorTests
         Assert.That(Ini("General", "1stRun"), [Is].EqualTo("3.0"))
         Dim šířka = Function() editor.TableLayoutPanel20.ColumnStyles(0).Width
         Assert.That(šířka(), [Is].EqualTo(20))
-        editor.KryptonGroup5.PerformClick()
+        ' A click on the panel's frame.
+        GetType(Control).GetMethod("OnClick", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(editor.KryptonGroup5, {EventArgs.Empty})
         Assert.That(šířka(), [Is].EqualTo(177))
         Klávesa(editor, Keys.Control Or Keys.Left)
         Assert.That(šířka(), [Is].EqualTo(20))
