@@ -1,6 +1,7 @@
 Imports System.IO.Compression
 
-''' <summary>Jobs 9, 10 and 32: the Home page's history and last note, and the Backup page.</summary>
+''' <summary>Jobs 9, 10 and 32: the Home page's history and last note, and the Backup page's button
+''' (the backup made at once on the manager's offer is tested with the manager).</summary>
 Public Class HomeBackupTests
     Inherits TestBase
 
@@ -60,18 +61,5 @@ Public Class HomeBackupTests
         záloha.KryptonButton1.PerformClick()
         Assert.That(Dialogy.Zprávy.Single(), Does.StartWith("Zálohu se nepodařilo vytvořit: "))
         File.Delete(Path.Combine(Složka, "Zálohy"))
-    End Sub
-
-    <Test>
-    Public Sub ManagersOfferMakesTheBackupAtOnceAndIsNotRepeated()
-        Poznámka("Práce", "úkoly", "mléko")
-        Dialogy.Answer("Yes")
-        Dim okno = Spustit("manager")
-        Stránka(Of Form_my_Backup)(okno)
-        Assert.That(Directory.GetFiles(Path.Combine(Složka, "Zálohy"), "*.zip").Length, [Is].EqualTo(1))
-        Assert.That(okno.VyvolatZálohu, [Is].EqualTo("hotovo"))
-        okno.KryptonCheckButton6.PerformClick()
-        Stránka(Of Form_my_manager)(okno)
-        Assert.That(Dialogy.Zprávy.Count, [Is].EqualTo(1))
     End Sub
 End Class
