@@ -86,7 +86,8 @@ Namespace ComponentFactory.Krypton.Toolkit
         TitleControl
     End Enum
 
-    ''' <summary>Holds named values; every change calls the owner's action (if any).</summary>
+    ''' <summary>Holds named values, the colours that back, border and text share among them; every
+    ''' change calls the owner's action (if any).</summary>
     Public MustInherit Class PaletteNode
         Private ReadOnly values As New Dictionary(Of String, Object)
         Private ReadOnly changed As Action
@@ -103,13 +104,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Protected Sub SetValue(v As Object, <CallerMemberName> Optional name As String = Nothing)
             values(name) = v
             If changed IsNot Nothing Then changed()
-        End Sub
-    End Class
-
-    Public Class PaletteBack
-        Inherits PaletteNode
-        Friend Sub New(changed As Action)
-            MyBase.New(changed)
         End Sub
         Public Property Color1 As Color
             Get
@@ -135,6 +129,13 @@ Namespace ComponentFactory.Krypton.Toolkit
                 SetValue(value)
             End Set
         End Property
+    End Class
+
+    Public Class PaletteBack
+        Inherits PaletteNode
+        Friend Sub New(changed As Action)
+            MyBase.New(changed)
+        End Sub
         Public Property GraphicsHint As PaletteGraphicsHint
             Get
                 Return GetValue(PaletteGraphicsHint.Inherit)
@@ -174,30 +175,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Friend Sub New(changed As Action)
             MyBase.New(changed)
         End Sub
-        Public Property Color1 As Color
-            Get
-                Return GetValue(Color.Empty)
-            End Get
-            Set(value As Color)
-                SetValue(value)
-            End Set
-        End Property
-        Public Property Color2 As Color
-            Get
-                Return GetValue(Color.Empty)
-            End Get
-            Set(value As Color)
-                SetValue(value)
-            End Set
-        End Property
-        Public Property ColorStyle As PaletteColorStyle
-            Get
-                Return GetValue(PaletteColorStyle.Inherit)
-            End Get
-            Set(value As PaletteColorStyle)
-                SetValue(value)
-            End Set
-        End Property
         Public Property DrawBorders As PaletteDrawBorders
             Get
                 Return GetValue(PaletteDrawBorders.Top Or PaletteDrawBorders.Bottom Or PaletteDrawBorders.Left Or PaletteDrawBorders.Right)
@@ -237,30 +214,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Friend Sub New(changed As Action)
             MyBase.New(changed)
         End Sub
-        Public Property Color1 As Color
-            Get
-                Return GetValue(Color.Empty)
-            End Get
-            Set(value As Color)
-                SetValue(value)
-            End Set
-        End Property
-        Public Property Color2 As Color
-            Get
-                Return GetValue(Color.Empty)
-            End Get
-            Set(value As Color)
-                SetValue(value)
-            End Set
-        End Property
-        Public Property ColorStyle As PaletteColorStyle
-            Get
-                Return GetValue(PaletteColorStyle.Inherit)
-            End Get
-            Set(value As PaletteColorStyle)
-                SetValue(value)
-            End Set
-        End Property
         Public Property Font As Font
             Get
                 Return GetValue(Of Font)(Nothing)
