@@ -66,13 +66,28 @@ Public Class MainWindowTests
 
     <Test>
     Public Sub SecondStartHandsItsArgumentToTheRunningWindow()
-        Dim okno = Spustit()
-        WaitFor(Function() Not okno.bgwWriteJumpList.IsBusy)
+        ZapsatIni("General", "1stRun", "3.0")
+        Dim cesta = Poznámka("Práce", "nákup", "mléko")
+        Dim okno = Spustit(cesta)
+        Dim editor = Stránka(Of Form_my_main)(okno)
+        WaitFor(Function() editor.tmFocusToText.Enabled AndAlso Not okno.bgwWriteJumpList.IsBusy)
+        editor.rtBox.AppendText(" a sýr")
         Dim aplikace = Gold_MyMemory_3.My.MyProject.Application
-        Dim další As New StartupNextInstanceEventArgs(New ReadOnlyCollection(Of String)({"backup"}), False)
-        GetType(WindowsFormsApplicationBase).GetMethod("OnStartupNextInstance", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(aplikace, {další})
+        Dim další = Sub(argument As String) GetType(WindowsFormsApplicationBase).GetMethod("OnStartupNextInstance", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(aplikace, {New StartupNextInstanceEventArgs(New ReadOnlyCollection(Of String)({argument}), False)})
+        ' The changed note is asked about and saved first; an unknown argument keeps Home.
+        Dialogy.Answer("Yes")
+        další("nesmysl")
+        Stránka(Of Form_Home)(okno)
+        Assert.That(Dialogy.Zprávy, [Is].EqualTo({"Máte neuloženou poznámku. Chcete jí uložit?"}))
+        Using box As New RichTextBox
+            box.LoadFile(Path.Combine(Uživatel, "Práce", "nákup.rtf"))
+            StringAssert.Contains(" a sýr", box.Text)
+        End Using
+        Assert.That(editor.IsDisposed And okno.KryptonCheckButton1.Checked And Not okno.KryptonCheckButton5.Checked, [Is].True)
+        WaitFor(Function() Not okno.bgwWriteJumpList.IsBusy)
+        další("backup")
         Stránka(Of Form_my_Backup)(okno)
-        Assert.That(okno.KryptonCheckButton7.Checked, [Is].True)
+        Assert.That(okno.KryptonCheckButton7.Checked And Not okno.VisibleEditor, [Is].True)
     End Sub
 
     <Test>

@@ -23,6 +23,10 @@ Namespace My
         Private Sub MyApplication_StartupNextInstance(ByVal sender As Object, ByVal e As Global.Microsoft.VisualBasic.ApplicationServices.StartupNextInstanceEventArgs) Handles Me.StartupNextInstance
             If e.CommandLine.Count > 0 Then Form1.CommandInputArg = e.CommandLine(0) Else Form1.CommandInputArg = ""
             Form1.openlast = True
+            ' A showing editor leaves as on a menu click: it asks about an unsaved note and disposes itself.
+            If Form1.VisibleEditor Then Form1.GroupForm.Panel.Controls.OfType(Of Form_my_main)().Last().ProcesUkládání()
+            ' Home stays for any other argument, so its button is pressed unless formShow presses another.
+            Form1.KryptonCheckButton1.Checked = True
             Form1.formShow()
         End Sub
 
