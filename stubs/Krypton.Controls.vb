@@ -126,7 +126,20 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Friend Overrides Sub ApplyStyle()
             MyBase.ApplyStyle()
-            If isChecked Then BackColor = ControlPaint.Dark(If(StateCommon.Back.Color1.IsEmpty, SystemColors.Control, StateCommon.Back.Color1))
+            If Palette IsNot Nothing Then
+                ' The palette's standalone button colours: text and back, the checked back while checked.
+                Dim styl As PaletteButtonStyle = Palette.ButtonStyles.ButtonStandalone
+                Styles.ApplyText(Me, styl.StateCommon.Content.ShortText)
+                Styles.ApplyBack(Me, If(isChecked, styl.StateCheckedNormal, styl.StateCommon).Back)
+            ElseIf isChecked Then
+                BackColor = ControlPaint.Dark(If(StateCommon.Back.Color1.IsEmpty, SystemColors.Control, StateCommon.Back.Color1))
+            End If
+        End Sub
+
+        ''' <summary>The designer fills the palette after handing it over, so it is shown once the button is made.</summary>
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            ApplyStyle()
         End Sub
     End Class
 
