@@ -116,11 +116,20 @@ Public Class EditorTests
 
     <Test>
     Public Sub FormattingButtonsChangeTheSelection()
+        Poznámka("Práce", "nákup", "jedna dva")
         Dim editor = NovýEditor()
-        Napsat(editor, "jedna dva")
+        Otevřít(editor, "Práce", "nákup")
         editor.rtBox.Select(0, 5)
+        ' Selecting with the mouse only shows the size; formatting alone makes the note unsaved.
+        GetType(Control).GetMethod("OnMouseUp", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(editor.rtBox, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Assert.That(Neuloženo(), [Is].False)
         editor.KryptonButton23.PerformClick()
         Assert.That(editor.rtBox.SelectionFont.Bold, [Is].True)
+        Assert.That(Neuloženo(), [Is].True)
+        editor.KryptonButton28.PerformClick()
+        editor.btnUlož.PerformClick()
+        StringAssert.Contains("\b jedna", File.ReadAllText(Path.Combine(Uživatel, "Práce", "nákup.rtf")))
+        StringAssert.Contains("\qc", File.ReadAllText(Path.Combine(Uživatel, "Práce", "nákup.rtf")))
         editor.KryptonButton31.PerformClick()
         Assert.That(editor.rtBox.SelectionFont.Underline, [Is].True)
         editor.KryptonButton25.PerformClick()
