@@ -55,11 +55,13 @@ Public Class HomeBackupTests
         End Using
         StringAssert.Contains(Path.GetFileName(zip), záloha.lblCesta.Text)
         Assert.That(okno.VyvolatZálohu, [Is].EqualTo("hotovo"))
+        ' A note held open by another program fails the zip half-way; no zip is left.
         Directory.Delete(Path.Combine(Složka, "Zálohy"), True)
-        File.WriteAllText(Path.Combine(Složka, "Zálohy"), "not a folder")
         Dialogy.Answer("OK")
-        záloha.KryptonButton1.PerformClick()
+        Using New FileStream(Path.Combine(Uživatel, "Práce", "úkoly.rtf"), FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            záloha.KryptonButton1.PerformClick()
+        End Using
         Assert.That(Dialogy.Zprávy.Single(), Does.StartWith("Zálohu se nepodařilo vytvořit: "))
-        File.Delete(Path.Combine(Složka, "Zálohy"))
+        Assert.That(Directory.GetFiles(Path.Combine(Složka, "Zálohy")), [Is].Empty)
     End Sub
 End Class
