@@ -40,13 +40,6 @@ Public Class EditorTests
         GetType(Control).GetMethod("ProcessCmdKey", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(editor.rtBox, {zpráva, klávesy})
     End Sub
 
-    Private Shared Function Obsah(cesta As String) As String
-        Using box As New RichTextBox
-            box.LoadFile(cesta, RichTextBoxStreamType.RichText)
-            Return box.Text.TrimEnd()
-        End Using
-    End Function
-
     Private Function Neuloženo() As Boolean
         Return okno.NeuloženáPoznámka
     End Function
@@ -116,7 +109,7 @@ Public Class EditorTests
 
     <Test>
     Public Sub FormattingButtonsChangeTheSelection()
-        Poznámka("Práce", "nákup", "jedna dva")
+        Dim cesta = Poznámka("Práce", "nákup", "jedna dva")
         Dim editor = NovýEditor()
         Otevřít(editor, "Práce", "nákup")
         editor.rtBox.Select(0, 5)
@@ -128,8 +121,9 @@ Public Class EditorTests
         Assert.That(Neuloženo(), [Is].True)
         editor.KryptonButton28.PerformClick()
         editor.btnUlož.PerformClick()
-        StringAssert.Contains("\b jedna", File.ReadAllText(Path.Combine(Uživatel, "Práce", "nákup.rtf")))
-        StringAssert.Contains("\qc", File.ReadAllText(Path.Combine(Uživatel, "Práce", "nákup.rtf")))
+        Dim rtf As String = File.ReadAllText(cesta)
+        StringAssert.Contains("\b jedna", rtf)
+        StringAssert.Contains("\qc", rtf)
         editor.KryptonButton31.PerformClick()
         Assert.That(editor.rtBox.SelectionFont.Underline, [Is].True)
         editor.KryptonButton25.PerformClick()

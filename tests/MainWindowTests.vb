@@ -79,10 +79,7 @@ Public Class MainWindowTests
         další("nesmysl")
         Stránka(Of Form_Home)(okno)
         Assert.That(Dialogy.Zprávy, [Is].EqualTo({"Máte neuloženou poznámku. Chcete jí uložit?"}))
-        Using box As New RichTextBox
-            box.LoadFile(Path.Combine(Uživatel, "Práce", "nákup.rtf"))
-            StringAssert.Contains(" a sýr", box.Text)
-        End Using
+        StringAssert.Contains(" a sýr", Obsah(cesta))
         Assert.That(editor.IsDisposed And okno.KryptonCheckButton1.Checked And Not okno.KryptonCheckButton5.Checked, [Is].True)
         WaitFor(Function() Not okno.bgwWriteJumpList.IsBusy)
         další("backup")

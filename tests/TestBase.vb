@@ -71,6 +71,14 @@ Public MustInherit Class TestBase
         Return Složka & "\" & Gold_MyMemory_3.My.MyProject.User.Name & "\" & skupina & "\" & název & ".rtf"
     End Function
 
+    ''' <summary>The text of a saved note, as a rich text box loads it.</summary>
+    Protected Shared Function Obsah(cesta As String) As String
+        Using box As New RichTextBox
+            box.LoadFile(cesta, RichTextBoxStreamType.RichText)
+            Return box.Text.TrimEnd()
+        End Using
+    End Function
+
     ''' <summary>Shows the main window as the program's start does and waits for its first page.</summary>
     Protected Function Spustit(ParamArray argumenty() As String) As Gold_MyMemory_3.Form1
         Dim okno As Gold_MyMemory_3.Form1 = Gold_MyMemory_3.My.MyProject.Forms.Form1
