@@ -98,16 +98,17 @@ Public Class Form1
         Dim imPath As String = ""
         Dim FileName As String = ""
         Dim ErBoyError As Boolean = False
-        ' The file count is taken once. Each pass moves whatever file is listed first, since moved
-        ' files leave the folder. A file that fails to move stays first, so the remaining passes
-        ' retry it. With no files the loop does not run and Importováno is not created.
+        Dim nepřesunuto As Integer = 0
+        ' The file count is taken once. Each pass moves the first file listed after those that
+        ' failed to move, since moved files leave the folder. With no files the loop does not run
+        ' and Importováno is not created.
         For a = 1 To My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\" & My.User.Name).Count
 
             If Not My.Computer.FileSystem.DirectoryExists(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\Importováno") Then
                 My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\Importováno")
             End If
 
-            FileName = My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\" & My.User.Name)(0)).Name
+            FileName = My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\" & My.User.Name)(nepřesunuto)).Name
 
             imPath = My.Application.Info.DirectoryPath & "\" & My.User.Name & "\" & FileName
 
@@ -118,6 +119,7 @@ Public Class Form1
 
             Catch ex As Exception
                 ErBoyError = True
+                nepřesunuto += 1
             End Try
         Next
         If ErBoyError = True Then
@@ -142,10 +144,10 @@ Public Class Form1
         If Přichytávání = True Then
             Dim winver As String = My.Computer.Info.OSVersion
             winver = winver
-            ' The first three characters of the OS version are compared as text, so "6.1" passes
-            ' and "6.0" does not.
+            ' The first three characters of the OS version are compared as a number, so "6.1" and
+            ' "10." pass and "6.0" does not.
             winver = winver.Substring(0, 3)
-            If winver > "6.0" Then
+            If Val(winver) > 6.0 Then
                 Přichytávání = True
 
             Else
@@ -235,7 +237,7 @@ Public Class Form1
             {úkoly})
 
         Dim weby As New JumpListCustomCategory("Online")
-        Dim PoLink1 As New JumpListLink("http:\\notes.example", "Navštívit web programu")
+        Dim PoLink1 As New JumpListLink("http://notes.example", "Navštívit web programu")
 
         weby.AddJumpListItems(PoLink1)
         Me.MYjumplist.AddCustomCategories(New JumpListCustomCategory() _
@@ -392,12 +394,12 @@ Public Class Form1
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwWriteJumpList.DoWork
-        ' Same text comparison of the OS version as in Form1_Load.
+        ' Same comparison of the OS version as in Form1_Load.
         Dim winver As String = My.Computer.Info.OSVersion
         winver = winver
         winver = winver.Substring(0, 3)
         'piš jumplist pokud je aktivní
-        If winver > "6.0" And Me.ShowInTaskbar = True Then ZápisJumplistu()
+        If Val(winver) > 6.0 And Me.ShowInTaskbar = True Then ZápisJumplistu()
     End Sub
 
     Private Sub KryptonCheckButton5_Click(sender As Object, e As EventArgs) Handles KryptonCheckButton5.Click

@@ -17,15 +17,13 @@ Partial Public Class Form_my_main
 
         ' The group folder is apppath\<user name>\<group text>. If it does not exist, GetFiles
         ' throws. If it holds no files, the loop does not run and both lists stay empty.
-        For j As Integer = 1 To My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & cbSkupina.Text).Count
+        For j As Integer = 1 To My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & cbSkupina.Text, FileIO.SearchOption.SearchTopLevelOnly, "*.rtf").Count
 
             ' The index is j - 1 because the loop counts from 1. The folder is listed again on
             ' each pass, so names taken together assume the folder does not change while the loop
             ' runs.
-            Dim a1 As String = My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & cbSkupina.Text)(j - 1)).Name
-            ' Strips the last four characters on the assumption of a dot plus a three-letter
-            ' extension, so "Shopping.txt" becomes "Shopping"; a longer extension leaves part of
-            ' it behind, and a name under four characters makes Remove throw.
+            Dim a1 As String = My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & cbSkupina.Text, FileIO.SearchOption.SearchTopLevelOnly, "*.rtf")(j - 1)).Name
+            ' Only .rtf files are listed, so stripping the last four characters drops ".rtf".
             cbPoznámka.Items.Add(a1.Remove(a1.Length - 4, 4))
         Next
         ' The side list is rebuilt only after the picker is filled, so it always holds the same

@@ -140,11 +140,10 @@ Partial Public Class Form_my_main
             ' nothing is changed.
             If rtBox.SelectionFont IsNot Nothing Then
                 Dim currentFont As System.Drawing.Font = rtBox.SelectionFont
-                Dim newFontStyle As System.Drawing.FontStyle
-                ' If the style is already set, newFontStyle stays Regular. Turning it off
-                ' therefore also clears any other bold, italic or underline on the selection.
+                Dim newFontStyle As System.Drawing.FontStyle = currentFont.Style And Not FontStyle.Bold
+                ' Only bold is turned on or off; the selection keeps its italic and underline.
                 If rtBox.SelectionFont.Bold = False Then
-                    newFontStyle = FontStyle.Bold
+                    newFontStyle = currentFont.Style Or FontStyle.Bold
                 End If
                 rtBox.SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
             End If
@@ -158,9 +157,9 @@ Partial Public Class Form_my_main
         Try
             If rtBox.SelectionFont IsNot Nothing Then
                 Dim currentFont As System.Drawing.Font = rtBox.SelectionFont
-                Dim newFontStyle As System.Drawing.FontStyle
+                Dim newFontStyle As System.Drawing.FontStyle = currentFont.Style And Not FontStyle.Underline
                 If rtBox.SelectionFont.Underline = False Then
-                    newFontStyle = FontStyle.Underline
+                    newFontStyle = currentFont.Style Or FontStyle.Underline
                 End If
                 rtBox.SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
             End If
@@ -174,9 +173,9 @@ Partial Public Class Form_my_main
         Try
             If rtBox.SelectionFont IsNot Nothing Then
                 Dim currentFont As System.Drawing.Font = rtBox.SelectionFont
-                Dim newFontStyle As System.Drawing.FontStyle
+                Dim newFontStyle As System.Drawing.FontStyle = currentFont.Style And Not FontStyle.Italic
                 If rtBox.SelectionFont.Italic = False Then
-                    newFontStyle = FontStyle.Italic
+                    newFontStyle = currentFont.Style Or FontStyle.Italic
                 End If
                 rtBox.SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
             End If
@@ -301,12 +300,12 @@ Partial Public Class Form_my_main
 
     Sub PrintLoadMargin()
         PageSetupDialog1.Document = Me.PrintDocument1
-        ' Loads the stored values as they are, without the 2.666 division used before preview and
-        ' print.
-        PageSetupDialog1.PageSettings.Margins.Left = ini.ReadInteger("PrintSet", "L", 20)
-        PageSetupDialog1.PageSettings.Margins.Right = ini.ReadInteger("PrintSet", "R", 20)
-        PageSetupDialog1.PageSettings.Margins.Top = ini.ReadInteger("PrintSet", "T", 20)
-        PageSetupDialog1.PageSettings.Margins.Bottom = ini.ReadInteger("PrintSet", "B", 20)
+        ' Multiplying by 0.394 undoes the division on saving, so confirming the dialog again keeps
+        ' the margins it stored.
+        PageSetupDialog1.PageSettings.Margins.Left = ini.ReadInteger("PrintSet", "L", 20) * 0.394
+        PageSetupDialog1.PageSettings.Margins.Right = ini.ReadInteger("PrintSet", "R", 20) * 0.394
+        PageSetupDialog1.PageSettings.Margins.Top = ini.ReadInteger("PrintSet", "T", 20) * 0.394
+        PageSetupDialog1.PageSettings.Margins.Bottom = ini.ReadInteger("PrintSet", "B", 20) * 0.394
     End Sub
 
     Private Sub KryptonContextMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles KryptonContextMenuItem2.Click
@@ -459,11 +458,13 @@ Partial Public Class Form_my_main
 
     Private Sub cbSkupina_SelectedValueChanged(sender As System.Object, e As System.EventArgs) Handles cbSkupina.SelectedValueChanged, cbPoznámka.SelectedValueChanged
         If ZobrazováníNázvu = False Then
+            ' Yes saves the note, a new one under a name it asks for, as the save button does.
             ' Declining clears the unsaved flag, so the note that is about to load starts out
             ' clean.
-            If otevřenáPoznámka <> "" And Form1.NeuloženáPoznámka = True Then
+            If Form1.NeuloženáPoznámka = True Then
                 If MsgBox("Máte neuloženou poznámku. Chcete jí uložit?", MsgBoxStyle.YesNo, "Neuložená poznámka") = MsgBoxResult.Yes Then
                     uložit = True
+                    btnUlož_Click(sender, New System.EventArgs)
                 Else
                     uložit = False
                     Form1.NeuloženáPoznámka = False

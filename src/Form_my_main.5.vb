@@ -19,7 +19,8 @@ Partial Public Class Form_my_main
 #Region "Podprogram pro uložení obsahu rtb do .rtf souboru"
     ''' <summary>
     ''' Saves the note if needed, then swaps this editor for the screen named in Form1.KamPoUložení
-    ''' and disposes itself. Form1.NeuloženáPoznámka decides whether the user is asked at all.
+    ''' and disposes itself. Form1.NeuloženáPoznámka decides whether the user is asked at all. A
+    ''' failed save keeps this editor and its unsaved note.
     ''' </summary>
     Public Sub ProcesUkládání() ' tímto sob přebírá funkci ukládání jiné forma, aby tato forma mohla být zlikvidována
 
@@ -35,6 +36,10 @@ Partial Public Class Form_my_main
                             rtBox.SaveFile(otevřenáPoznámka, System.Windows.Forms.RichTextBoxStreamType.RichText)
                         Catch ex As Exception
                             MsgBox("Selhalo ukládání poznámky")
+                            ' The note stays open and unsaved, and the editor goes on.
+                            Form1.VyvolatUložení = False
+                            tmFocusToText.Enabled = True
+                            Exit Sub
                         End Try
 
                 End Select
@@ -101,6 +106,11 @@ Partial Public Class Form_my_main
                             rtBox.SaveFile(otevřenáPoznámka, System.Windows.Forms.RichTextBoxStreamType.RichText) 'uloží aktivní poznámku
                         Catch ex As Exception
                             MsgBox("Selhalo ukládání poznámky")
+                            ' The note stays open, unsaved and unnamed, and the editor goes on.
+                            otevřenáPoznámka = ""
+                            Form1.VyvolatUložení = False
+                            tmFocusToText.Enabled = True
+                            Exit Sub
                         End Try
 
                     ' "No" discards the note without saving and clears the save request flags.
@@ -206,9 +216,16 @@ Partial Public Class Form_my_main
             nověOtevřeno = True
             tmFocusToText.Enabled = True
 
-            ' With the RichText stream type, LoadFile throws on a file that is not RTF.
-            ' OpenInputLine is cleared only after a successful load.
-            rtBox.LoadFile(otevřenáPoznámka, System.Windows.Forms.RichTextBoxStreamType.RichText)
+            ' With the RichText stream type, LoadFile throws on a file that is not RTF. The editor
+            ' then says so and starts as a new note, so saving never overwrites that file.
+            Try
+                rtBox.LoadFile(otevřenáPoznámka, System.Windows.Forms.RichTextBoxStreamType.RichText)
+            Catch ex As Exception
+                MsgBox("Poznámku se nepodařilo otevřít: " & ex.Message)
+                otevřenáPoznámka = ""
+                nověOtevřeno = False
+                ZobrazitNázev()
+            End Try
 
             Form1.OpenInputLine = ""
 

@@ -57,21 +57,22 @@ Private Sub Form_my_manager_Load(sender As System.Object, e As System.EventArgs)
 
     Dim adresiny As Integer
     Dim adresina As Integer = 1
-    adresiny = My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & Me.listSložky.SelectedItem).Count
+    adresiny = My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & Me.listSložky.SelectedItem, FileIO.SearchOption.SearchTopLevelOnly, "*.rtf").Count
 
     Dim server_folder As String
     Do Until adresina > adresiny
 
-      server_folder = My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & Me.listSložky.SelectedItem)(adresina - 1)).Name
+      server_folder = My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & Me.listSložky.SelectedItem, FileIO.SearchOption.SearchTopLevelOnly, "*.rtf")(adresina - 1)).Name
       ' Cuts the last four characters to hide the ".rtf" extension, e.g. "ukol.rtf" becomes
-      ' "ukol". Every file in the folder is listed, whatever its extension.
+      ' "ukol". Only .rtf files are listed.
       Me.listPoznámky.Items.Add(server_folder.Remove(server_folder.Length - 4, 4))
 
       adresina = adresina + 1
     Loop
 
-    ' The old otevřenáPoznámka still points at a note from the previous group. The note buttons
-    ' stay off until a note from this group is picked.
+    ' The note from the previous group is let go, so moving acts on no note until one from this
+    ' group is picked. The note buttons stay off until then.
+    otevřenáPoznámka = ""
     Me.KryptonButton6.Enabled = True
     Me.KryptonButton2.Enabled = False
     Me.KryptonButton3.Enabled = False

@@ -22,8 +22,8 @@ Public Class mini
 
     Private Sub mini_Load(sender As Object, e As EventArgs) Handles Me.Load
         Me.Location = New Point _
-        (My.Computer.Screen.WorkingArea.Width - Me.Width, _
-        My.Computer.Screen.WorkingArea.Height - Me.Height)
+        (My.Computer.Screen.WorkingArea.Right - Me.Width, _
+        My.Computer.Screen.WorkingArea.Bottom - Me.Height)
     End Sub
 
     ''' <summary>

@@ -229,8 +229,12 @@ Public Class EditorTests
         Dialogy.Answer("OK")
         editor.KryptonContextMenuItem1.PerformClick()
         Dim okraje = editor.PageSetupDialog1.PageSettings.Margins
-        Assert.That({Ini("PrintSet", "L"), Ini("PrintSet", "R"), Ini("PrintSet", "T"), Ini("PrintSet", "B")},
-                    [Is].EqualTo({CStr(okraje.Left / 0.394), CStr(okraje.Right / 0.394), CStr(okraje.Top / 0.394), CStr(okraje.Bottom / 0.394)}))
+        Dim uložené = Function() {Ini("PrintSet", "L"), Ini("PrintSet", "R"), Ini("PrintSet", "T"), Ini("PrintSet", "B")}
+        Dim první = uložené()
+        Assert.That(první, [Is].EqualTo({CStr(okraje.Left / 0.394), CStr(okraje.Right / 0.394), CStr(okraje.Top / 0.394), CStr(okraje.Bottom / 0.394)}))
+        Dialogy.Answer("OK")
+        editor.KryptonContextMenuItem1.PerformClick()
+        Assert.That(uložené(), [Is].EqualTo(první), "confirming again keeps the margins")
         Dim tisky As New List(Of List(Of Boolean))
         AddHandler editor.PrintDocument1.BeginPrint, Sub() tisky.Add(New List(Of Boolean))
         AddHandler editor.PrintDocument1.PrintPage, Sub(o, e) tisky.Last().Add(e.HasMorePages)
@@ -338,6 +342,49 @@ Public Class EditorTests
         Dialogy.Answer("OK")
         editor.btnUlož.PerformClick()
         Assert.That(Dialogy.Zprávy, [Is].EqualTo({"Selhalo ukládání poznámky"}))
+        ' Leaving through a page button: Yes, the save fails, and the note stays open and unsaved.
+        Napsat(editor, "?")
+        Dialogy.Answer("Yes", "OK")
+        okno.KryptonCheckButton1.PerformClick()
+        WaitFor(Function() Dialogy.Zprávy.Count = 3)
+        Pump(300)
+        Assert.That(Dialogy.Zprávy.Skip(1), [Is].EqualTo({Otázka, "Selhalo ukládání poznámky"}))
+        Assert.That(editor.IsDisposed Or okno.GroupForm.Panel.Controls.OfType(Of Form_Home).Any(), [Is].False)
+        Assert.That(editor.rtBox.Text.TrimEnd(), [Is].EqualTo("mléko!?"))
+        Assert.That(Neuloženo() And editor.tmFocusToText.Enabled, [Is].True)
+    End Sub
+
+    <Test>
+    Public Sub PickingAnotherNoteAsksAboutANewNoteAndYesSavesIt()
+        Poznámka("Práce", "nákup", "mléko")
+        Dim editor = NovýEditor()
+        editor.KryptonListBox1.SelectedItem = "Práce"
+        ' Typed in two goes: the first change after a pick counts as loading.
+        Napsat(editor, "ná")
+        Napsat(editor, "pad")
+        Dialogy.Answer("Yes", "nápad")
+        editor.cbPoznámka.SelectedItem = "nákup"
+        Assert.That(Dialogy.Zprávy.First(), [Is].EqualTo(Otázka))
+        Assert.That(Obsah(Path.Combine(Uživatel, "Nezařazeno", "nápad.rtf")), [Is].EqualTo("nápad"))
+        Assert.That(editor.rtBox.Text.TrimEnd(), [Is].EqualTo("mléko"))
+        Assert.That(Neuloženo(), [Is].False)
+    End Sub
+
+    <Test>
+    Public Sub FileThatIsNotRtfIsReportedAndTheEditorStartsANewNote()
+        ZapsatIni("General", "1stRun", "3.0")
+        Directory.CreateDirectory(Path.Combine(Uživatel, "Práce"))
+        Dim cesta = Path.Combine(Uživatel, "Práce", "text.txt")
+        File.WriteAllText(cesta, "Jan\'s seznam")
+        Dialogy.Answer("OK")
+        okno = Spustit(cesta)
+        Dim editor = Načtený()
+        Assert.That(Dialogy.Zprávy.Single(), Does.StartWith("Poznámku se nepodařilo otevřít: "))
+        Assert.That(editor.lblPoznámka.Text, [Is].EqualTo("Nová neuložená poznámka"))
+        Assert.That(okno.OpenInputLine, [Is].Empty)
+        Napsat(editor, "nový")
+        Assert.That(Neuloženo(), [Is].True)
+        Assert.That(File.ReadAllText(cesta), [Is].EqualTo("Jan\'s seznam"))
     End Sub
 
     <Test>
@@ -369,6 +416,14 @@ Public Class EditorTests
         editor.KryptonButton23.PerformClick()
         editor.KryptonButton23.PerformClick()
         Assert.That(editor.rtBox.SelectionFont.Bold, [Is].False)
+        ' Each button turns its own style on and off and keeps the others.
+        editor.KryptonButton25.PerformClick()
+        editor.KryptonButton23.PerformClick()
+        editor.KryptonButton31.PerformClick()
+        Assert.That(editor.rtBox.SelectionFont.Style, [Is].EqualTo(FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline))
+        editor.KryptonButton23.PerformClick()
+        editor.KryptonButton25.PerformClick()
+        Assert.That(editor.rtBox.SelectionFont.Style, [Is].EqualTo(FontStyle.Underline))
         editor.KryptonNumericUpDown1.Value = 1
         Dialogy.Answer("OK")
         editor.KryptonButton29.PerformClick()

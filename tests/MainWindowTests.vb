@@ -34,11 +34,15 @@ Public Class MainWindowTests
         Spustit().Dispose()
         Assert.That(File.Exists(Path.Combine(Uživatel, "Importováno", "stará.rtf")), [Is].True)
         Assert.That(File.Exists(Path.Combine(Uživatel, "stará.rtf")), [Is].False)
-        ' A name already in Importováno stays where it is, and the start says so.
-        File.WriteAllText(Path.Combine(Uživatel, "stará.rtf"), "{\rtf1 b}")
+        ' A name already in Importováno stays where it is, the other notes move, and the start says so.
+        For Each název In {"stará", "druhá", "třetí"}
+            File.WriteAllText(Path.Combine(Uživatel, název & ".rtf"), "{\rtf1 b}")
+        Next
+        Dim první = Path.GetFileName(FileIO.FileSystem.GetFiles(Uživatel)(0))
+        File.WriteAllText(Path.Combine(Uživatel, "Importováno", první), "{\rtf1 a}")
         Dialogy.Answer("OK")
         Spustit()
-        Assert.That(File.Exists(Path.Combine(Uživatel, "stará.rtf")), [Is].True)
+        Assert.That(Directory.GetFiles(Uživatel).Select(Function(f) Path.GetFileName(f)), [Is].EquivalentTo({první, "stará.rtf"}.Distinct()))
         Assert.That(Dialogy.Zprávy, Has.Member("Nepodařilo se importovat některé poznámky ze starší verze"))
     End Sub
 

@@ -55,6 +55,13 @@ Public Class ManagerTests
         m = Nový()
         Vybrat(m, "Práce")
         Assert.That(m.listPoznámky.Items, [Is].EqualTo({"nákup"}))
+        ' A note picked in another group before this one is not moved.
+        m.listPoznámky.SelectedItem = "nákup"
+        Vybrat(m, "Doma")
+        m.cbSkupina.SelectedItem = "Práce"
+        Dialogy.Answer("OK")
+        m.KryptonButton1.PerformClick()
+        Assert.That(File.Exists(Path.Combine(Uživatel, "Práce", "nákup.rtf")), [Is].True)
     End Sub
 
     <Test>

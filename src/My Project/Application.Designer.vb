@@ -25,6 +25,8 @@ Namespace My
             Form1.openlast = True
             ' A showing editor leaves as on a menu click: it asks about an unsaved note and disposes itself.
             If Form1.VisibleEditor Then Form1.GroupForm.Panel.Controls.OfType(Of Form_my_main)().Last().ProcesUkládání()
+            ' A note that failed to save keeps its editor, and the argument is dropped.
+            If Form1.VisibleEditor Then Return
             ' Home stays for any other argument, so its button is pressed unless formShow presses another.
             Form1.KryptonCheckButton1.Checked = True
             Form1.formShow()
