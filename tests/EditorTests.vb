@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 11 to 21: the note editor (Form_my_main) as the main window hosts it. Note texts keep to
+''' The note editor (Form_my_main) as the main window hosts it. Note texts keep to
 ''' Windows-1252 letters: Mono's RichTextBox writes other Czech letters into RTF wrongly.
 ''' </summary>
 Public Class EditorTests
@@ -44,7 +44,7 @@ Public Class EditorTests
         Return okno.NeuloženáPoznámka
     End Function
 
-    ' ---- one test per job ----
+    ' ---- the editor's tasks ----
 
     <Test>
     Public Sub GroupsListTheirNotesAndAChosenNoteLoads()

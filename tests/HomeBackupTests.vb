@@ -1,6 +1,6 @@
 Imports System.IO.Compression
 
-''' <summary>Jobs 9, 10 and 32: the Home page's history and last note, and the Backup page's button
+''' <summary>The Home page's history and last note, and the Backup page's button
 ''' (the backup made at once on the manager's offer is tested with the manager).</summary>
 Public Class HomeBackupTests
     Inherits TestBase

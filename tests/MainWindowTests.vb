@@ -2,7 +2,7 @@ Imports System.Collections.ObjectModel
 Imports System.Reflection
 Imports Microsoft.VisualBasic.ApplicationServices
 
-''' <summary>Jobs 1 to 8: the main window's start, pages, closing, tray and jump list.</summary>
+''' <summary>The main window's start, pages, closing, tray and jump list.</summary>
 Public Class MainWindowTests
     Inherits TestBase
 

@@ -1,4 +1,4 @@
-''' <summary>Jobs 22 to 31: the notes manager (Form_my_manager) as Form1 hosts it.</summary>
+''' <summary>The notes manager (Form_my_manager) as Form1 hosts it.</summary>
 Public Class ManagerTests
     Inherits TestBase
 

@@ -1,4 +1,4 @@
-''' <summary>Jobs 33 to 35: the settings page (Form_Settings) as Form1 hosts it.</summary>
+''' <summary>The settings page (Form_Settings) as Form1 hosts it.</summary>
 Public Class SettingsTests
     Inherits TestBase
 
@@ -72,9 +72,9 @@ Public Class SettingsTests
     End Sub
 End Class
 
-''' <summary>Jobs 36 and 37: the activation page (Form_Aktivace). Its key list is \myGold.act in the
+''' <summary>The activation page (Form_Aktivace). Its key list is \myGold.act in the
 ''' system folder, which is / here; the keys written there are made up and none is valid. Its web
-''' button (job 38) opens the web address at once, so no test presses it.</summary>
+''' button opens the web address at once, so no test presses it.</summary>
 Public Class AktivaceTests
     Inherits TestBase
 
@@ -127,7 +127,7 @@ Public Class AktivaceTests
     End Sub
 End Class
 
-''' <summary>Job 39: the about page (Form_About). Its web button is not pressed: no test reaches the
+''' <summary>The about page (Form_About). Its web button is not pressed: no test reaches the
 ''' network.</summary>
 Public Class AboutTests
     Inherits TestBase
