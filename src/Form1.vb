@@ -132,18 +132,17 @@ Public Class Form1
 
 
         ' Opac is stored as a percentage. 85 becomes 0.85, the opacity the fade-in stops at.
-        Průhlednost = CInt(ini.ReadInteger("General", "Opac", 100)) / 100
+        Průhlednost = ini.ReadInteger("General", "Opac", 100) / 100
 
         ' CBool accepts "True" or "False" text. Any other stored text throws here.
         Me.TopMost = CBool(ini.ReadString("General", "OnTop", "False"))
         Me.ShowInTaskbar = CBool(ini.ReadString("General", "OnTask", "True"))
 
         ini.Write("Stat", "StSum0", ini.ReadInteger("Stat", "StSum", 0) + 1)
-        ini.Write("Stat", "StLast0", CDate(Date.Now))
+        ini.Write("Stat", "StLast0", Date.Now)
 
         If Přichytávání = True Then
             Dim winver As String = My.Computer.Info.OSVersion
-            winver = winver
             ' The first three characters of the OS version are compared as a number, so "6.1" and
             ' "10." pass and "6.0" does not.
             winver = winver.Substring(0, 3)
@@ -256,11 +255,9 @@ Public Class Form1
         ' command line.
         If openlast = False Then getCommandLineArgs()
 
-        Dim uzivControl As New System.Windows.Forms.UserControl
-
         GroupForm.Panel.Controls.Clear()
         ' Home is loaded first and stays for "red", an empty argument or anything unrecognised.
-        uzivControl = New Form_Home()
+        Dim uzivControl As New Form_Home()
         uzivControl.Dock = DockStyle.Fill
         GroupForm.Panel.Controls.Add(uzivControl)
 
@@ -269,8 +266,7 @@ Public Class Form1
         ElseIf CommandInputArg = "actme" Then
 
             GroupForm.Panel.Controls.Clear()
-            Dim uzivControl2 As New System.Windows.Forms.UserControl
-            uzivControl2 = New Form_Aktivace()
+            Dim uzivControl2 As New Form_Aktivace()
             uzivControl2.Dock = DockStyle.Fill
             ' Checking the button keeps the highlighted menu entry in KryptonCheckSet1 matched to
             ' the page shown.
@@ -280,8 +276,7 @@ Public Class Form1
         ElseIf CommandInputArg = "backup" Then
 
             GroupForm.Panel.Controls.Clear()
-            Dim uzivControl3 As New System.Windows.Forms.UserControl
-            uzivControl3 = New Form_my_Backup()
+            Dim uzivControl3 As New Form_my_Backup()
             uzivControl3.Dock = DockStyle.Fill
             KryptonCheckButton7.Checked = True
             GroupForm.Panel.Controls.Add(uzivControl3)
@@ -289,8 +284,7 @@ Public Class Form1
         ElseIf CommandInputArg = "manager" Then
 
             GroupForm.Panel.Controls.Clear()
-            Dim uzivControl4 As New System.Windows.Forms.UserControl
-            uzivControl4 = New Form_my_manager()
+            Dim uzivControl4 As New Form_my_manager()
             uzivControl4.Dock = DockStyle.Fill
             KryptonCheckButton6.Checked = True
             GroupForm.Panel.Controls.Add(uzivControl4)
@@ -301,8 +295,7 @@ Public Class Form1
             OpenInputLine = CommandInputArg
 
             GroupForm.Panel.Controls.Clear()
-            Dim uzivControl5 As New System.Windows.Forms.UserControl
-            uzivControl5 = New Form_my_main()
+            Dim uzivControl5 As New Form_my_main()
             uzivControl5.Dock = DockStyle.Fill
             GroupForm.Panel.Controls.Add(uzivControl5)
             KryptonCheckButton5.Checked = True
@@ -396,7 +389,6 @@ Public Class Form1
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwWriteJumpList.DoWork
         ' Same comparison of the OS version as in Form1_Load.
         Dim winver As String = My.Computer.Info.OSVersion
-        winver = winver
         winver = winver.Substring(0, 3)
         'piš jumplist pokud je aktivní
         If Val(winver) > 6.0 And Me.ShowInTaskbar = True Then ZápisJumplistu()

@@ -291,10 +291,10 @@ Partial Public Class Form_my_main
         If PageSetupDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Margins come in hundredths of an inch. One inch, 100, is stored as 100 / 0.394,
             ' about 253.8.
-            ini.Write("PrintSet", "L", CType(PageSetupDialog1.PageSettings.Margins.Left / 0.394, String))
-            ini.Write("PrintSet", "R", CType(PageSetupDialog1.PageSettings.Margins.Right / 0.394, String))
-            ini.Write("PrintSet", "T", CType(PageSetupDialog1.PageSettings.Margins.Top / 0.394, String))
-            ini.Write("PrintSet", "B", CType(PageSetupDialog1.PageSettings.Margins.Bottom / 0.394, String))
+            ini.Write("PrintSet", "L", PageSetupDialog1.PageSettings.Margins.Left / 0.394)
+            ini.Write("PrintSet", "R", PageSetupDialog1.PageSettings.Margins.Right / 0.394)
+            ini.Write("PrintSet", "T", PageSetupDialog1.PageSettings.Margins.Top / 0.394)
+            ini.Write("PrintSet", "B", PageSetupDialog1.PageSettings.Margins.Bottom / 0.394)
         End If
     End Sub
 
@@ -492,8 +492,7 @@ Partial Public Class Form_my_main
         Me.Dispose()
         Form1.VisibleEditor = False
 
-        Dim ctrl As UserControl = New UserControl
-        ctrl = New Form_my_main
+        Dim ctrl As UserControl = New Form_my_main
         Form1.NeuloženáPoznámka = False
 
         ctrl.Dock = DockStyle.Fill

@@ -121,7 +121,6 @@ Private Sub Form_my_manager_Load(sender As System.Object, e As System.EventArgs)
   Private Sub ReloadManažer()
     Form1.GroupForm.Panel.Controls.Clear()
     Dim UsCntrl As UserControl
-    UsCntrl = New UserControl
     UsCntrl = New Form_my_manager
     UsCntrl.Dock = DockStyle.Fill
     Form1.GroupForm.Panel.Controls.Add(UsCntrl)
