@@ -97,7 +97,7 @@ Public Class Form1
         My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\" & My.User.Name)
         Dim imPath As String = ""
         Dim FileName As String = ""
-        Dim ErBoyError As Boolean = False
+        Dim ImportError As Boolean = False
         Dim nepřesunuto As Integer = 0
         ' The file count is taken once. Each pass moves the first file listed after those that
         ' failed to move, since moved files leave the folder. With no files the loop does not run
@@ -118,11 +118,11 @@ Public Class Form1
                 My.Computer.FileSystem.MoveFile(imPath, My.Application.Info.DirectoryPath & "\" & My.User.Name & "\Importováno\" & FileName, False)
 
             Catch ex As Exception
-                ErBoyError = True
+                ImportError = True
                 nepřesunuto += 1
             End Try
         Next
-        If ErBoyError = True Then
+        If ImportError = True Then
             MsgBox("Nepodařilo se importovat některé poznámky ze starší verze")
         End If
         downloadActdate.RunWorkerAsync()
@@ -325,7 +325,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub timOpaciting_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timOpacitingON.Tick
+    Private Sub timOpacitingON_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timOpacitingON.Tick
         ' The opacity steps up by 0.04 per tick, 25 ticks from 0 to 1.0, and stops at or above
         ' Průhlednost.
         If Me.Opacity > Průhlednost Or Me.Opacity = Průhlednost Then
@@ -353,7 +353,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub KryptonCheckButton2_Click_1(sender As Object, e As EventArgs) Handles KryptonCheckButton2.Click
+    Private Sub KryptonCheckButton2_Click(sender As Object, e As EventArgs) Handles KryptonCheckButton2.Click
         If VisibleEditor = True Then
             KamPoUložení = "Settings"
             VyvolatUložení = True
@@ -386,7 +386,7 @@ Public Class Form1
         GroupForm.Panel.Controls.Add(uzivControl)
     End Sub
 
-    Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwWriteJumpList.DoWork
+    Private Sub bgwWriteJumpList_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwWriteJumpList.DoWork
         ' Same comparison of the OS version as in Form1_Load.
         Dim winver As String = My.Computer.Info.OSVersion
         winver = winver.Substring(0, 3)

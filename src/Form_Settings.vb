@@ -107,19 +107,19 @@ Public Class Form_Settings
         test = MsgBox("Chcete smazat historii naposledy otevřených poznámek?", MsgBoxStyle.YesNo)
         If test = MsgBoxResult.Yes Then
             Dim tex As New RichTextBox
-            Dim hitory As String = ""
+            Dim history As String = ""
             Try
                 ' A missing or unreadable file leaves the text empty.
                 tex.LoadFile(My.Application.Info.DirectoryPath & "\history.txt", RichTextBoxStreamType.UnicodePlainText)
-                hitory = tex.Text
+                history = tex.Text
             Catch ex As Exception
                 tex.Text = ""
             End Try
 
             ' Loaded text is discarded, and the file is overwritten with this single timestamped
             ' line.
-            hitory = Now & " Historie poznámek smazána uživatelem " & My.User.Name
-            tex.Text = hitory
+            history = Now & " Historie poznámek smazána uživatelem " & My.User.Name
+            tex.Text = history
 
             tex.SaveFile(My.Application.Info.DirectoryPath & "\history.txt", RichTextBoxStreamType.UnicodePlainText)
         End If

@@ -57,7 +57,7 @@ Partial Public Class Form_my_main
 
     End Sub
 
-    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles tmFocusToText.Tick
+    Private Sub tmFocusToText_Tick(sender As System.Object, e As System.EventArgs) Handles tmFocusToText.Tick
         ' The timer keeps polling the flags Form1 sets and mirrors the unsaved state onto the two
         ' buttons.
         If Form1.GiveFocus = True Then

@@ -63,13 +63,13 @@ Partial Class Form_my_main
     Me.KryptonListBox2 = New ComponentFactory.Krypton.Toolkit.KryptonListBox()
     Me.rtBox = New rtbPrint.RichTextBoxPrintCtrl.RichTextBoxPrintCtrl()
     Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-    Me.ZredoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+    Me.SchránkaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.CCopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.VPasteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.XCutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.KrokToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-    Me.ZredoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-    Me.UudoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+    Me.ZUndoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+    Me.YRedoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.PísmoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.BBoldToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.IItalicToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -862,17 +862,17 @@ Partial Class Form_my_main
     Me.XCutToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
     Me.XCutToolStripMenuItem.Text = "Vyjmout"
     '
-    'ZredoToolStripMenuItem1
+    'ZUndoToolStripMenuItem
     '
-    Me.ZredoToolStripMenuItem1.Name = "ZredoToolStripMenuItem1"
-    Me.ZredoToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Z), System.Windows.Forms.Keys)
-    Me.ZredoToolStripMenuItem1.Text = "Krok zpět"
+    Me.ZUndoToolStripMenuItem.Name = "ZUndoToolStripMenuItem"
+    Me.ZUndoToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Z), System.Windows.Forms.Keys)
+    Me.ZUndoToolStripMenuItem.Text = "Krok zpět"
     '
-    'UudoToolStripMenuItem
+    'YRedoToolStripMenuItem
     '
-    Me.UudoToolStripMenuItem.Name = "UudoToolStripMenuItem"
-    Me.UudoToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Y), System.Windows.Forms.Keys)
-    Me.UudoToolStripMenuItem.Text = "Krok vpřed"
+    Me.YRedoToolStripMenuItem.Name = "YRedoToolStripMenuItem"
+    Me.YRedoToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Y), System.Windows.Forms.Keys)
+    Me.YRedoToolStripMenuItem.Text = "Krok vpřed"
     '
     'BBoldToolStripMenuItem
     '
@@ -928,15 +928,15 @@ Partial Class Form_my_main
     Me.MaxiMiniEditorToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Up), System.Windows.Forms.Keys)
     Me.MaxiMiniEditorToolStripMenuItem.Text = "Zapnout/Vypnout velký editor"
     '
-    'ZredoToolStripMenuItem
+    'SchránkaToolStripMenuItem
     '
-    Me.ZredoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CCopyToolStripMenuItem, Me.VPasteToolStripMenuItem, Me.XCutToolStripMenuItem})
-    Me.ZredoToolStripMenuItem.Name = "ZredoToolStripMenuItem"
-    Me.ZredoToolStripMenuItem.Text = "Schránka"
+    Me.SchránkaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CCopyToolStripMenuItem, Me.VPasteToolStripMenuItem, Me.XCutToolStripMenuItem})
+    Me.SchránkaToolStripMenuItem.Name = "SchránkaToolStripMenuItem"
+    Me.SchránkaToolStripMenuItem.Text = "Schránka"
     '
     'KrokToolStripMenuItem
     '
-    Me.KrokToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ZredoToolStripMenuItem1, Me.UudoToolStripMenuItem})
+    Me.KrokToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ZUndoToolStripMenuItem, Me.YRedoToolStripMenuItem})
     Me.KrokToolStripMenuItem.Name = "KrokToolStripMenuItem"
     Me.KrokToolStripMenuItem.Text = "Krok"
     '
@@ -954,7 +954,7 @@ Partial Class Form_my_main
     '
     'MenuStrip1
     '
-    Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ZredoToolStripMenuItem, Me.KrokToolStripMenuItem, Me.PísmoToolStripMenuItem, Me.OstatníToolStripMenuItem})
+    Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SchránkaToolStripMenuItem, Me.KrokToolStripMenuItem, Me.PísmoToolStripMenuItem, Me.OstatníToolStripMenuItem})
     Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
     Me.MenuStrip1.Name = "MenuStrip1"
     Me.MenuStrip1.Size = New System.Drawing.Size(712, 24)

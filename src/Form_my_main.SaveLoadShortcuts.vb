@@ -49,50 +49,50 @@ Partial Public Class Form_my_main
                 Select Case MsgBox("Máte neuloženou poznámku. Chcete jí uložit?", MsgBoxStyle.YesNo, "Neuložená poznámka")
                     Case MsgBoxResult.Yes
 
-                        Dim zdarma_název As String = ""
-                        Dim ureadyName As Boolean = False
+                        Dim volný_název As String = ""
+                        Dim platnýNázev As Boolean = False
 
                         Do
 
                             ' InputBox returns an empty string on Cancel, so cancelling only
                             ' brings the prompt back. The loop ends only with a non-empty name
                             ' that is unused in Nezařazeno and free of forbidden characters.
-                            zdarma_název = "" ' obsah proměnné je v každém kole cyklu smazán
+                            volný_název = "" ' obsah proměnné je v každém kole cyklu smazán
 
-                            zdarma_název = InputBox("Zadejte název nově uložené poznámky." & vbCrLf & "(Bude uložena do složky ""Nezařazené"")", "Uložení poznámky", "") ' zadání volného názvu souboru
+                            volný_název = InputBox("Zadejte název nově uložené poznámky." & vbCrLf & "(Bude uložena do složky ""Nezařazené"")", "Uložení poznámky", "") ' zadání volného názvu souboru
 
-                            If My.Computer.FileSystem.FileExists(apppath & "\" & My.User.Name & "\Nezařazeno\" & zdarma_název & ".rtf") = True Then ' kontrola již stávajících souborů, dvojice soubor/adresář nemůže existovat 2x  
+                            If My.Computer.FileSystem.FileExists(apppath & "\" & My.User.Name & "\Nezařazeno\" & volný_název & ".rtf") = True Then ' kontrola již stávajících souborů, dvojice soubor/adresář nemůže existovat 2x  
 
                                 MsgBox("Poznámka s tímto názvem již existuje, zadejte prosím jiný název")
-                                ureadyName = False
+                                platnýNázev = False
 
-                            ElseIf zdarma_název = "" Then
+                            ElseIf volný_název = "" Then
 
                                 MsgBox("Neplatný název. Zadejte prosím jiný")
-                                ureadyName = False
+                                platnýNázev = False
 
                             Else
 
-                                ureadyName = True
+                                platnýNázev = True
 
                                 ' kontrola vhodnosti názvu:
-                                For Pos = 0 To zdarma_název.Length - 1
-                                    If (zdarma_název(Pos) = "/" Or
-                                    zdarma_název(Pos) = "\" Or
-                                    zdarma_název(Pos) = ":" Or
-                                    zdarma_název(Pos) = "?" Or
-                                    zdarma_název(Pos) = """" Or
-                                    zdarma_název(Pos) = ">" Or
-                                    zdarma_název(Pos) = "<" Or
-                                    zdarma_název(Pos) = "|" Or
-                                    zdarma_název(Pos) = "*") Then
+                                For Pos = 0 To volný_název.Length - 1
+                                    If (volný_název(Pos) = "/" Or
+                                    volný_název(Pos) = "\" Or
+                                    volný_název(Pos) = ":" Or
+                                    volný_název(Pos) = "?" Or
+                                    volný_název(Pos) = """" Or
+                                    volný_název(Pos) = ">" Or
+                                    volný_název(Pos) = "<" Or
+                                    volný_název(Pos) = "|" Or
+                                    volný_název(Pos) = "*") Then
 
                                         MsgBox("Pro názvy nelze použít nepovolené znaky: \ / : ? " & """" & " < > | *")
-                                        ureadyName = False
+                                        platnýNázev = False
                                     End If
                                 Next
                             End If
-                        Loop Until ureadyName = True
+                        Loop Until platnýNázev = True
 
                         ' SaveFile does not create folders, so the folder must exist first.
                         ' CreateDirectory does nothing if it is already there.
@@ -100,7 +100,7 @@ Partial Public Class Form_my_main
 
                         ' Once this path is set, later calls take the first branch and save to the
                         ' same file without asking for a name.
-                        otevřenáPoznámka = apppath & "\" & My.User.Name & "\Nezařazeno\" & zdarma_název & ".rtf"
+                        otevřenáPoznámka = apppath & "\" & My.User.Name & "\Nezařazeno\" & volný_název & ".rtf"
 
                         Try
                             rtBox.SaveFile(otevřenáPoznámka, System.Windows.Forms.RichTextBoxStreamType.RichText) 'uloží aktivní poznámku
@@ -330,7 +330,7 @@ Partial Public Class Form_my_main
     ''' Has no Handles clause, so it runs only when called. The JumpList entry pairs the group and
     ''' note name with the open file path.
     ''' </summary>
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ZápisOblíbenéPoznámky(sender As System.Object, e As System.EventArgs)
 
         ' toho je tu zapotřebí pro použití JumpList
 
@@ -480,12 +480,12 @@ Partial Public Class Form_my_main
         KryptonButton14_Click(sender, New System.EventArgs) ' vloží
     End Sub
 
-    Private Sub ZredoToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ZredoToolStripMenuItem1.Click
-        KryptonButton22_Click(sender, New System.EventArgs) ' opakuje
+    Private Sub ZUndoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ZUndoToolStripMenuItem.Click
+        KryptonButton22_Click(sender, New System.EventArgs) ' zpět
     End Sub
 
-    Private Sub UudoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles UudoToolStripMenuItem.Click
-        KryptonButton24_Click(sender, New System.EventArgs) ' zpět
+    Private Sub YRedoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles YRedoToolStripMenuItem.Click
+        KryptonButton24_Click(sender, New System.EventArgs) ' opakuje
     End Sub
 
     Private Sub BBoldToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles BBoldToolStripMenuItem.Click

@@ -50,13 +50,13 @@ Partial Public Class Form_my_main
     Friend WithEvents ToolTip2 As System.Windows.Forms.ToolTip
     Friend WithEvents TableLayoutPanel20 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents ZredoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SchránkaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CCopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents XCutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VPasteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KrokToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ZredoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents UudoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZUndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents YRedoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PísmoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BBoldToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UUnderlineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

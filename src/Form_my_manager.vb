@@ -15,13 +15,13 @@ Private Sub Form_my_manager_Load(sender As System.Object, e As System.EventArgs)
     ' lists, so each list holds the same groups in the same order.
     adresiny = My.Computer.FileSystem.GetDirectories(apppath & "\" & My.User.Name).Count 
 
-    Dim server_folder As String
+    Dim název_složky As String
     Do Until adresina > adresiny
 
-      server_folder = My.Computer.FileSystem.GetDirectoryInfo(My.Computer.FileSystem.GetDirectories(apppath & "\" & My.User.Name)(adresina - 1)).Name
-      Me.listSložky.Items.Add(server_folder)
-      Me.cbSkupina.Items.Add(server_folder)
-      Me.cbSkupinaDel.Items.Add(server_folder)
+      název_složky = My.Computer.FileSystem.GetDirectoryInfo(My.Computer.FileSystem.GetDirectories(apppath & "\" & My.User.Name)(adresina - 1)).Name
+      Me.listSložky.Items.Add(název_složky)
+      Me.cbSkupina.Items.Add(název_složky)
+      Me.cbSkupinaDel.Items.Add(název_složky)
    
       adresina = adresina + 1
     Loop
@@ -59,13 +59,13 @@ Private Sub Form_my_manager_Load(sender As System.Object, e As System.EventArgs)
     Dim adresina As Integer = 1
     adresiny = My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & Me.listSložky.SelectedItem, FileIO.SearchOption.SearchTopLevelOnly, "*.rtf").Count
 
-    Dim server_folder As String
+    Dim název_souboru As String
     Do Until adresina > adresiny
 
-      server_folder = My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & Me.listSložky.SelectedItem, FileIO.SearchOption.SearchTopLevelOnly, "*.rtf")(adresina - 1)).Name
+      název_souboru = My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & Me.listSložky.SelectedItem, FileIO.SearchOption.SearchTopLevelOnly, "*.rtf")(adresina - 1)).Name
       ' Cuts the last four characters to hide the ".rtf" extension, e.g. "ukol.rtf" becomes
       ' "ukol". Only .rtf files are listed.
-      Me.listPoznámky.Items.Add(server_folder.Remove(server_folder.Length - 4, 4))
+      Me.listPoznámky.Items.Add(název_souboru.Remove(název_souboru.Length - 4, 4))
 
       adresina = adresina + 1
     Loop
